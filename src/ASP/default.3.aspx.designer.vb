@@ -6,69 +6,6 @@ Namespace ASP
 Partial Public Class preferences_default_aspx
     Inherits Global.preferences_default
 
-    '''<summary>
-    '''Label2 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label2 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''ShowActionsToolbarAlert control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ShowActionsToolbarAlert As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''ShowActionsToolbar control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ShowActionsToolbar As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''Label4 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label4 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''SortPasswordListGridsAlert control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SortPasswordListGridsAlert As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''Label7 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''SortHomeFolderGridsAlert control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents SortHomeFolderGridsAlert As Global.System.Web.UI.WebControls.Image
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel2() As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As New Global.System.Web.UI.WebControls.Label()

@@ -6,21 +6,6 @@ Namespace ASP
 Partial Public Class preferences_default_aspx
     Inherits Global.preferences_default
 
-    '''<summary>
-    '''Image1 control.
-    '''</summary>
-    Protected WithEvents Image1 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''Image2 control.
-    '''</summary>
-    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''UserAccountPolicyLabel control.
-    '''</summary>
-    Protected WithEvents UserAccountPolicyLabel As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control48() As Global.Telerik.Web.UI.AjaxUpdatedControl
         Dim updatedControl As New Global.Telerik.Web.UI.AjaxUpdatedControl()
