@@ -76,7 +76,7 @@ Namespace ASP
         ''' The trace calls only report data and never write page output, so removing them leaves
         ''' the rendered page unchanged.
         ''' </summary>
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If

@@ -171,8 +171,8 @@ Namespace ASP
             Me.__BuildControlTree(Me)
             Me.AddWrappedFileDependencies(__fileDependencies)
             ' Request validation is switched off for this page and its controls, so posted text
-            ' reaches the handlers without the built-in markup check.
-            Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
+            ' reaches the handlers without the built-in markup check: Web.config does it (pages
+            ' validateRequest="false"), as Mono's System.Web has no ValidateRequestMode.
         End Sub
 
         <DebuggerNonUserCode()>

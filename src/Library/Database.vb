@@ -7,11 +7,14 @@ Namespace Passwordstate
     ''' </summary>
     Friend NotInheritable Class Database
 
+        ' Read once, when the class is first used.
+        Private Shared ReadOnly ConnectionString As String = System.Configuration.ConfigurationManager.ConnectionStrings("AppDatabase").ConnectionString
+
         Private Sub New()
         End Sub
 
         Private Shared Function Open() As Npgsql.NpgsqlConnection
-            Dim _Connection As New Npgsql.NpgsqlConnection(System.Configuration.ConfigurationManager.ConnectionStrings("AppDatabase").ConnectionString)
+            Dim _Connection As New Npgsql.NpgsqlConnection(ConnectionString)
             _Connection.Open()
             Return _Connection
         End Function

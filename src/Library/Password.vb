@@ -55,12 +55,12 @@ Namespace Passwordstate
                      _Weights(2) * _Casing +
                      _Weights(3) * Part(_Symbols, MinimumSymbol)
 
-            Return Math.Max(0, Math.Min(100, CInt(Math.Round(_Score, MidpointRounding.AwayFromZero))))
+            Return System.Math.Max(0, System.Math.Min(100, CInt(System.Math.Round(_Score, System.MidpointRounding.AwayFromZero))))
         End Function
 
         ' How far a count meets its minimum: 0 to 1.
         Private Shared Function Part(ByVal Count As Integer, ByVal Minimum As Integer) As Double
-            Return Math.Min(1.0, Count / Math.Max(1, Minimum))
+            Return System.Math.Min(1.0, Count / System.Math.Max(1, Minimum))
         End Function
 
     End Class

@@ -56,11 +56,11 @@ Namespace Telerik.Web.UI
             MyBase.OnPreRender(e)
             If _alerts.Count = 0 OrElse Page Is Nothing Then Return
             Dim script As New System.Text.StringBuilder()
-            script.Append("window.addEventListener('load', function () {").Append(vbLf)
+            script.Append(vbLf).Append("window.addEventListener('load', function () {").Append(vbLf)
             For Each message As String In _alerts
                 script.Append("    alert(").Append(ScriptString(message)).Append(");").Append(vbLf)
             Next
-            script.Append("});")
+            script.Append("});").Append(vbLf)
             Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), ClientID & "_Alert", script.ToString(), True)
         End Sub
 

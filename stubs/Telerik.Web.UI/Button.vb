@@ -11,8 +11,6 @@ Namespace Telerik.Web.UI
         Inherits RadWebControl
         Implements IPostBackEventHandler
 
-        Private _clickReference As String
-
         Public Event Click As EventHandler
 
         Public Property Text As String
@@ -28,30 +26,39 @@ Namespace Telerik.Web.UI
 
         Public Property CausesValidation As Boolean = True
 
+        ''' <summary>Written as the disabled attribute, so a disabled control posts nothing.</summary>
+        Public Overrides ReadOnly Property SupportsDisabledAttribute As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
                 Return HtmlTextWriterTag.Input
             End Get
         End Property
 
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            _clickReference = Nothing
-            If Page IsNot Nothing AndAlso CausesValidation AndAlso Page.GetValidators(String.Empty).Count > 0 Then
-                ' The button submits the form itself; the reference only runs the validators first.
-                Dim options As New PostBackOptions(Me, String.Empty)
-                options.ClientSubmit = False
-                options.PerformValidation = True
-                _clickReference = Page.ClientScript.GetPostBackEventReference(options, False)
-            End If
-        End Sub
+        ''' <summary>
+        ''' The click's script when the page has validators: it runs them first, and the button
+        ''' submits the form itself. Asked for while rendering, as ASP.NET's own buttons do, so the
+        ''' hidden fields it registers are written once.
+        ''' </summary>
+        Private Function ClickReference() As String
+            If Page Is Nothing OrElse Not CausesValidation OrElse Page.GetValidators(String.Empty).Count = 0 Then Return Nothing
+            Dim options As New PostBackOptions(Me, String.Empty)
+            options.ClientSubmit = False
+            options.PerformValidation = True
+            Return Page.ClientScript.GetPostBackEventReference(options, False)
+        End Function
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "submit")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Value, Text)
-            If Not String.IsNullOrEmpty(_clickReference) AndAlso IsEnabled Then
-                writer.AddAttribute(HtmlTextWriterAttribute.Onclick, _clickReference)
+            If IsEnabled Then
+                Dim reference As String = ClickReference()
+                If Not String.IsNullOrEmpty(reference) Then writer.AddAttribute(HtmlTextWriterAttribute.Onclick, reference)
             End If
             MyBase.AddAttributesToRender(writer)
         End Sub

@@ -59,10 +59,12 @@ Namespace Telerik.Web.UI
             Get
                 Dim value As String = CStr(ViewState("SelectedColor"))
                 If String.IsNullOrEmpty(value) Then Return System.Drawing.Color.Empty
-                Return System.Drawing.ColorTranslator.FromHtml(value)
+                ' An unnamed colour, so that ColorTranslator.ToHtml gives "#RRGGBB" (not "White").
+                Dim color As System.Drawing.Color = System.Drawing.ColorTranslator.FromHtml(value)
+                Return System.Drawing.Color.FromArgb(color.R, color.G, color.B)
             End Get
             Set(value As System.Drawing.Color)
-                ViewState("SelectedColor") = System.Drawing.ColorTranslator.ToHtml(value)
+                ViewState("SelectedColor") = If(value.IsEmpty, "", HexColor(value))
             End Set
         End Property
 
@@ -134,8 +136,7 @@ Namespace Telerik.Web.UI
                 If custom Is Nothing OrElse Not CustomColorPattern.IsMatch(custom) Then Return False
                 posted = custom
             End If
-            Dim color As System.Drawing.Color = System.Drawing.ColorTranslator.FromHtml(posted)
-            SelectedColor = System.Drawing.Color.FromArgb(color.R, color.G, color.B)
+            SelectedColor = System.Drawing.ColorTranslator.FromHtml(posted)
             Return False
         End Function
 

@@ -28,22 +28,20 @@ Namespace Telerik.Web.UI
 
     Public Delegate Sub RadComboBoxSelectedIndexChangedEventHandler(sender As Object, e As RadComboBoxSelectedIndexChangedEventArgs)
 
-    ''' <summary>One entry of a RadComboBox. Its state is kept by the combo that holds it.</summary>
+    ''' <summary>
+    ''' One entry of a RadComboBox. It is a WebControl for the properties the page sets on it
+    ''' (CssClass, Font, ToolTip, BackColor, Enabled, attributes); the combo that holds it keeps
+    ''' its state and renders it as an option.
+    ''' </summary>
     Public Class RadComboBoxItem
-        Inherits Control
-        Implements IAttributeAccessor
+        Inherits WebControl
 
         Private _visible As Boolean = True
-        Private ReadOnly _attributes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
         Public Property Text As String = ""
         Public Property Value As String = ""
-        Public Property ToolTip As String = ""
         Public Property ImageUrl As String = ""
-        Public Property CssClass As String = ""
-        Public Property BackColor As System.Drawing.Color = System.Drawing.Color.Empty
         Public Property IsSeparator As Boolean
-        Public Property Enabled As Boolean = True
 
         ''' <summary>Set by the owning combo: at most one of its items is selected.</summary>
         Friend Property Selected As Boolean
@@ -65,20 +63,11 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
-        Public Function GetAttribute(key As String) As String Implements IAttributeAccessor.GetAttribute
-            Dim result As String = Nothing
-            _attributes.TryGetValue(key, result)
-            Return result
-        End Function
-
-        Public Sub SetAttribute(key As String, value As String) Implements IAttributeAccessor.SetAttribute
-            _attributes(key) = value
-        End Sub
-
         Private Const FlagSeparator As Integer = 1
         Private Const FlagEnabled As Integer = 2
         Private Const FlagVisible As Integer = 4
         Private Const FlagSelected As Integer = 8
+        Private Const FlagItalic As Integer = 16
 
         ''' <summary>The item's state as the combo stores it in view state.</summary>
         Friend Function SaveState() As Object()
@@ -87,9 +76,10 @@ Namespace Telerik.Web.UI
             If Enabled Then flags = flags Or FlagEnabled
             If _visible Then flags = flags Or FlagVisible
             If Selected Then flags = flags Or FlagSelected
+            If Font.Italic Then flags = flags Or FlagItalic
             Dim backColorValue As Object = Nothing
             If Not BackColor.IsEmpty Then backColorValue = BackColor.ToArgb()
-            Return New Object() {Text, Value, ToolTip, ImageUrl, CssClass, backColorValue, flags, GetAttribute("style")}
+            Return New Object() {Text, Value, ToolTip, ImageUrl, CssClass, backColorValue, flags, Attributes("style")}
         End Function
 
         Friend Shared Function FromState(state As Object()) As RadComboBoxItem
@@ -105,7 +95,8 @@ Namespace Telerik.Web.UI
             item.Enabled = (flags And FlagEnabled) <> 0
             item._visible = (flags And FlagVisible) <> 0
             item.Selected = (flags And FlagSelected) <> 0
-            If state(7) IsNot Nothing Then item.SetAttribute("style", CStr(state(7)))
+            If (flags And FlagItalic) <> 0 Then item.Font.Italic = True
+            If state(7) IsNot Nothing Then item.Attributes("style") = CStr(state(7))
             Return item
         End Function
 
@@ -150,7 +141,6 @@ Namespace Telerik.Web.UI
         Implements IPostBackDataHandler
 
         Private ReadOnly _items As New RadComboBoxItemCollection()
-        Private _postBackReference As String
         Private _oldText As String
         Private _oldValue As String
 
@@ -224,12 +214,12 @@ Namespace Telerik.Web.UI
         End Sub
 
         ''' <summary>
-        ''' The item the browser shows: the selected one, or with none selected the first one that
-        ''' can be chosen (a select with no selected option shows its first enabled option).
+        ''' The item the browser shows: the selected one when it is rendered, else the first one
+        ''' that can be chosen (a select with no selected option shows its first enabled option).
         ''' </summary>
         Private Function ShownIndex() As Integer
             Dim index As Integer = SelectedIndex
-            If index >= 0 Then Return index
+            If index >= 0 AndAlso _items(index).Visible Then Return index
             For i As Integer = 0 To _items.Count - 1
                 If _items(i).IsChoosable Then Return i
             Next
@@ -304,21 +294,18 @@ Namespace Telerik.Web.UI
 
 #Region "Rendering"
 
+        ''' <summary>Written as the disabled attribute, so a disabled control posts nothing.</summary>
+        Public Overrides ReadOnly Property SupportsDisabledAttribute As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
                 Return HtmlTextWriterTag.Select
             End Get
         End Property
-
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            _postBackReference = Nothing
-            If AutoPostBack AndAlso Page IsNot Nothing Then
-                Dim options As New PostBackOptions(Me, String.Empty)
-                options.PerformValidation = CausesValidation AndAlso Page.GetValidators(String.Empty).Count > 0
-                _postBackReference = Page.ClientScript.GetPostBackEventReference(options, False)
-            End If
-        End Sub
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)
@@ -331,8 +318,12 @@ Namespace Telerik.Web.UI
             If Not MaxHeight.IsEmpty Then
                 writer.AddStyleAttribute("max-height", MaxHeight.ToString(System.Globalization.CultureInfo.InvariantCulture))
             End If
-            If Not String.IsNullOrEmpty(_postBackReference) AndAlso IsEnabled Then
-                writer.AddAttribute(HtmlTextWriterAttribute.Onchange, _postBackReference)
+            If AutoPostBack AndAlso IsEnabled AndAlso Page IsNot Nothing Then
+                ' Asked for while rendering, as ASP.NET's own lists do, so the hidden fields it
+                ' registers are written once.
+                Dim options As New PostBackOptions(Me, String.Empty)
+                options.PerformValidation = CausesValidation AndAlso Page.GetValidators(String.Empty).Count > 0
+                writer.AddAttribute(HtmlTextWriterAttribute.Onchange, Page.ClientScript.GetPostBackEventReference(options, False))
             End If
         End Sub
 
@@ -379,7 +370,8 @@ Namespace Telerik.Web.UI
             If Not item.BackColor.IsEmpty Then
                 style.Append("background-color:").Append(System.Drawing.ColorTranslator.ToHtml(item.BackColor)).Append(";")
             End If
-            Dim own As String = item.GetAttribute("style")
+            If item.Font.Italic Then style.Append("font-style:italic;")
+            Dim own As String = item.Attributes("style")
             If Not String.IsNullOrEmpty(own) Then style.Append(own)
             Return style.ToString()
         End Function

@@ -336,7 +336,7 @@ Namespace Telerik.Web.UI
                         Dim script As String = PostBackScript("Filter")
                         writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
                         writer.AddAttribute(HtmlTextWriterAttribute.Name, FilterFieldName(column))
-                        writer.AddAttribute(HtmlTextWriterAttribute.Value, FilterText(column))
+                        writer.AddAttribute(HtmlTextWriterAttribute.Value, If(FilterText(column), ""))
                         writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgFilterBox")
                         writer.AddAttribute("onkeydown", "if(event.keyCode==13){" & script & ";return false;}")
                         If Not column.FilterControlWidth.IsEmpty Then

@@ -196,7 +196,7 @@ Namespace Telerik.Web.UI
             "    var multiPageId = strip.getAttribute('data-multipage');" & vbLf &
             "    if (multiPageId) {" & vbLf &
             "        document.getElementById(multiPageId + '_state').value = index;" & vbLf &
-            "        var views = document.querySelectorAll('div[data-multipage=""' + multiPageId + '""]');" & vbLf &
+            "        var views = document.querySelectorAll('div[data-pageview-of=""' + multiPageId + '""]');" & vbLf &
             "        for (var j = 0; j < views.length; j++) {" & vbLf &
             "            views[j].style.display = (j == index) ? '' : 'none';" & vbLf &
             "        }" & vbLf &
@@ -367,7 +367,7 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)
             Dim multiPage As RadMultiPage = Owner
-            If multiPage IsNot Nothing Then writer.AddAttribute("data-multipage", multiPage.ClientID)
+            If multiPage IsNot Nothing Then writer.AddAttribute("data-pageview-of", multiPage.ClientID)
             If Not Selected Then writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none")
         End Sub
 
