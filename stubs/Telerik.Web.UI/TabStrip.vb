@@ -176,9 +176,20 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             If Page IsNot Nothing Then
+                Page.ClientScript.RegisterClientScriptBlock(GetType(RadTabStrip), "RadTabStrip_Style", TabStyle, False)
                 Page.ClientScript.RegisterClientScriptBlock(GetType(RadTabStrip), "RadTabStrip_Select", TabScript, True)
             End If
         End Sub
+
+        ''' <summary>The tabs side by side; the selected one stands out, a disabled one is greyed.</summary>
+        Private Const TabStyle As String =
+            "<style type=""text/css"">" & vbLf &
+            ".rtsUL { list-style: none; margin: 0; padding: 0; border-bottom: 1px solid #bbb; }" & vbLf &
+            ".rtsLI { display: inline-block; margin: 0 2px -1px 0; }" & vbLf &
+            ".rtsLink { display: inline-block; padding: 6px 12px; border: 1px solid #bbb; background-color: #f2f2f2; color: inherit; text-decoration: none; cursor: pointer; }" & vbLf &
+            ".rtsSelected .rtsLink { background-color: #fff; border-bottom-color: #fff; font-weight: bold; }" & vbLf &
+            ".rtsDisabled .rtsLink { color: #999; cursor: default; }" & vbLf &
+            "</style>" & vbLf
 
         ''' <summary>
         ''' Selects tab "index" of the strip that holds "link": marks its list item, stores the
