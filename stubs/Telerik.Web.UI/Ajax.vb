@@ -1,6 +1,6 @@
 ' Stand-in for the commercial control suite's RadAjaxManager and RadAjaxPanel, written from the
 ' page's calls. Partial-page updates are stood in by full postbacks: the AJAX settings are kept as
-' given, the panel is a plain div, and the manager's alerts run once the response has loaded.
+' given, the panel is a plain div, and the manager's alerts run once the form has loaded.
 Namespace Telerik.Web.UI
 
     ''' <summary>A control that one AJAX setting refreshes.</summary>
@@ -30,18 +30,20 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>
-    ''' Renders no markup of its own. Each Alert call adds alert(message); the calls run in order
-    ''' after the window has loaded, from one startup script at the end of the form.
+    ''' Renders no markup of its own. Each Alert call adds alert(message) as a startup script of
+    ''' its own, so the alerts run once the form has loaded, in call order, also among the page's
+    ''' other startup scripts (SavePreferences' PreferencesSaved comes after the alerts before it).
     ''' </summary>
     Public Class RadAjaxManager
         Inherits RadWebControl
 
-        Private ReadOnly _alerts As New List(Of String)()
+        Private _alertCount As Integer
 
         Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
 
         Public Sub Alert(message As String)
-            _alerts.Add(message)
+            _alertCount += 1
+            Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), ClientID & "_Alert" & _alertCount, "alert(" & ScriptString(message) & ");", True)
         End Sub
 
         ''' <summary>
@@ -51,18 +53,6 @@ Namespace Telerik.Web.UI
         Private Shared Function ScriptString(message As String) As String
             Return HttpUtility.JavaScriptStringEncode(If(message, ""), True).Replace("\\n", "\n")
         End Function
-
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            If _alerts.Count = 0 OrElse Page Is Nothing Then Return
-            Dim script As New System.Text.StringBuilder()
-            script.Append(vbLf).Append("window.addEventListener('load', function () {").Append(vbLf)
-            For Each message As String In _alerts
-                script.Append("    alert(").Append(ScriptString(message)).Append(");").Append(vbLf)
-            Next
-            script.Append("});").Append(vbLf)
-            Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), ClientID & "_Alert", script.ToString(), True)
-        End Sub
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)
         End Sub
