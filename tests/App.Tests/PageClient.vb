@@ -64,6 +64,14 @@ Public Class PageClient
         Return Nothing
     End Function
 
+    ''' <summary>The value of the checked radio button of that name, disabled or not.</summary>
+    Public Function CheckedValue(ByVal Name As String) As String
+        For Each tag As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(Html, "<input\b[^>]*>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If Attribute(tag.Value, "name") = Name AndAlso HasFlag(tag.Value, "checked") Then Return Attribute(tag.Value, "value")
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>Whether the element with that id is rendered disabled.</summary>
     Public Function IsDisabled(ByVal Id As String) As Boolean
         Dim tag = System.Text.RegularExpressions.Regex.Match(Html, "<(input|select|a|textarea)\b[^>]*\bid=""" & System.Text.RegularExpressions.Regex.Escape(Id) & """[^>]*>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
