@@ -72,11 +72,13 @@ Public Class PageClient
         Return Nothing
     End Function
 
-    ''' <summary>Whether the element with that id is rendered disabled.</summary>
+    ''' <summary>Whether the element with that id is rendered disabled (a link: without its href).</summary>
     Public Function IsDisabled(ByVal Id As String) As Boolean
         Dim tag = System.Text.RegularExpressions.Regex.Match(Html, "<(input|select|a|textarea)\b[^>]*\bid=""" & System.Text.RegularExpressions.Regex.Escape(Id) & """[^>]*>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         If Not tag.Success Then Throw New Xunit.Sdk.XunitException("No element with id " & Id)
-        Return System.Text.RegularExpressions.Regex.IsMatch(tag.Value, "\bdisabled\b", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        ' A disabled link is rendered without its href.
+        If tag.Groups(1).Value.ToLowerInvariant() = "a" Then Return Attribute(tag.Value, "href") Is Nothing
+        Return HasFlag(tag.Value, "disabled")
     End Function
 
     Private Sub Post(ByVal Values As Dictionary(Of String, String))
