@@ -26,10 +26,6 @@ Namespace Passwordstate
                                         ByVal UsePrefix As Boolean, ByVal Prefix As String, ByVal MinimumNumbers As Integer, ByVal MaximumNumbers As Integer,
                                         ByVal PasswordType As String, ByVal NumberPosition As String, ByVal MinimumSymbols As Integer, ByVal ExcludedCharacters As String,
                                         ByVal UseSuffix As Boolean, ByVal Suffix As String) As String
-            If PasswordType <> "P" Then Throw New System.NotSupportedException("Only random-character passwords (type ""P"") are generated.")
-            If NumberPosition <> "D" And NumberPosition <> "S" And NumberPosition <> "E" Then Throw New System.ArgumentException("NumberPosition must be ""D"", ""S"" or ""E"".")
-            If MinLength < 0 Or MaxLength < MinLength Then Throw New System.ArgumentException("The length range is empty.")
-
             Dim _Pool As String = ""
             If IncludeLowerCase Then _Pool &= LowerCase
             If IncludeUpperCase Then _Pool &= UpperCase
