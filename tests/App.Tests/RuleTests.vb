@@ -168,6 +168,25 @@ Public Class RuleTests
     End Sub
 
     <Xunit.Fact>
+    Public Sub HiddenSecretsShowOnlyTheirClearButtons()
+        SetSystemSetting("hide_2fa_secrets", True)
+        Passwordstate.Database.Execute("UPDATE users SET yubi_type = '1', yubi_secret_key = @Key, google_tf_secret_key = @Google WHERE user_id = @UserID", "Key", "JBSWY3DPEHPK3PXP", "Google", New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10}, "UserID", Ajones)
+        Dim page = PageClient.Open(Ajones)
+        For Each panel In {"OTP", "YubikeyOTP", "GoogleOTP"}
+            Xunit.Assert.Contains("id=""" & panel & "Hidden""", page.Html)
+            Xunit.Assert.DoesNotContain("id=""" & panel & "Visible""", page.Html)
+        Next
+
+        page.Click("ClearOTPSecretButton2")
+        Xunit.Assert.Equal("", page.Fields("OTPSecretKey"))
+        page.Click("ClearYubiKeyOTPSecretButton2")
+        Xunit.Assert.Equal("", page.Fields("YubiSecretKey"))
+        page.Click("ClearButton2")
+        Xunit.Assert.Equal("", page.Fields("SecretKey"))
+        Xunit.Assert.False(page.IsDisabled("GenerateButton"))
+    End Sub
+
+    <Xunit.Fact>
     Public Sub IgnoredURLsPageSortAndFilterAndAnEmptyURLAddsNothing()
         For i = 1 To 10
             Passwordstate.Database.Execute("INSERT INTO browser_extension_ignored_urls (user_id, url) VALUES (@UserID, @URL)", "UserID", Ajones, "URL", "https://site" & i.ToString("00") & ".example")
