@@ -38,7 +38,7 @@ Partial Public Class preferences_default
                     ' read from the text box, which was loaded from session just above.
                     URL = String.Format("otpauth://totp/{0}?secret={1}&period={2}", UserName, Session("OTPSecretKey"), TOTPTimeStep.Text)
                 Case "1" ' HOTP
-                    URL = String.Format("otpauth://hotp/{0}?secret={1}&period={2}", UserName, Session("OTPSecretKey"), TOTPTimeStep.Text)
+                    URL = String.Format("otpauth://hotp/{0}?secret={1}&counter={2}", UserName, Session("OTPSecretKey"), HOTPUserCounter.Text)
                 Case "2" ' Steam
                     URL = String.Format("otpauth://totp/{0}?secret={1}", UserName, Session("OTPSecretKey"))
             End Select
@@ -107,7 +107,7 @@ Partial Public Class preferences_default
                 Case "1" ' Time Based
                     URL = String.Format("otpauth://totp/{0}?secret={1}&period={2}", UserName, Session("YubiSecretKey"), YubiTOTPTimeStep.Text)
                 Case "2" ' Event Based
-                    URL = String.Format("otpauth://hotp/{0}?secret={1}&period={2}", UserName, Session("YubiSecretKey"), YubiTOTPTimeStep.Text)
+                    URL = String.Format("otpauth://hotp/{0}?secret={1}&counter={2}", UserName, Session("YubiSecretKey"), YubiHOTPUserCounter.Text)
             End Select
 
             YubiKeyOTPBarcode.Text = URL
@@ -374,8 +374,9 @@ Partial Public Class preferences_default
     End Sub
 
     ''' <summary>
-    ''' Returns True when compliance is not mandatory. Otherwise a score equal to the threshold
-    ''' passes: with a threshold of 70, a score of 70 passes and 69 fails.
+    ''' Returns True when compliance is not mandatory or no new password is given. Otherwise a
+    ''' score equal to the threshold passes: with a threshold of 70, a score of 70 passes and 69
+    ''' fails.
     ''' </summary>
     Function FormsPasswordComplianceCheck() As Boolean
         Dim PwdStrengthResults As Integer
@@ -387,7 +388,7 @@ Partial Public Class preferences_default
         PasswordStrengthCompliance = 0
 
         ' ToString needs this session entry to be set. A missing entry throws here.
-        If Session("ComplianceMandatory").ToString = "True" Then
+        If Session("ComplianceMandatory").ToString = "True" And Me.Password.Text <> "" Then
             PwdStrengthResults = Passwordstate.Password.getPasswordStrength(Me.Password.Text, Session("CalculationWeightings"), Session("PreferredPasswordLength"), Session("MinimumLowerCaseCharacters"), Session("MinimumNumericCharacters"), Session("MinimumSymbolCharacters"), Session("MinimumUpperCaseCharacters"), Session("RequiresUpperAndLowerCase"))
             PasswordStrengthCompliance = Session("PasswordStrengthCompliance")
 
@@ -402,11 +403,16 @@ Partial Public Class preferences_default
     Protected Sub SaveCloseButton_Click(sender As Object, e As EventArgs) Handles SaveCloseButton.Click
         Dim [Continue] As Boolean = True
 
-        ' Save and Close checks only that the two password fields match.
-        If System.Web.HttpContext.Current.Session("FormsBasedAuthentication") = True Then
+        ' Save and Close checks the new password as Save does.
+        If FormsPasswordReset.Visible Then
             If Me.Password.Text <> Me.ConfirmPassword.Text Then
                 [Continue] = False
                 RadAjaxManager1.Alert("The Password and Confirm Password fields do not match. Please try again.")
+            End If
+
+            If FormsPasswordComplianceCheck() = False Then
+                [Continue] = False
+                RadAjaxManager1.Alert("The Password you specified does not meet the criteria of the specified Password Strength Policy. Please use a stronger password.")
             End If
         End If
 
@@ -462,9 +468,9 @@ Partial Public Class preferences_default
                 End If
             End If
 
-            ' This result alone decides whether the preferences are written and the client script
-            ' runs.
-            SavedSuccessfully = Save2FASecrets()
+            ' With the password result, this decides whether the preferences are written and the
+            ' client script runs.
+            SavedSuccessfully = Save2FASecrets() And SavedSuccessfully
 
             If SavedSuccessfully = True Then
                 Passwordstate.User.UpdateUserPreferences(HomePasswordListID, RadioButtonList1.SelectedItem.Value, AutoGenerateRadio.SelectedValue, LocaleComboBox.SelectedValue,

@@ -197,8 +197,7 @@ Partial Class preferences_default
         ' Options 4 and 7 are the only ones that need a ScramblePad PIN. Other options skip both
         ' checks.
         If AuthenticationOption.SelectedValue = 4 Or AuthenticationOption.SelectedValue = 7 Then
-            ' This calls the class's own IsNumeric, not the VB runtime one. A leading minus passes
-            ' here and counts toward the length check below.
+            ' This calls the class's own IsNumeric, not the VB runtime one. Only digits pass.
             If IsNumeric(ScramblePadPin.Text) = False Then
                 _ReturnValue = False
                 _ErrorMessage = "Please enter a valid number for the ScramblePad Pin Number." + "\n"
@@ -227,13 +226,12 @@ Partial Class preferences_default
     End Function
 
     ''' <summary>
-    ''' Accepts an optional leading minus followed by at least one digit. For example, "42" and "-7"
-    ''' pass, while "", "-", "4-2" and "1.5" fail. The Integer 0 or 1 converts to the Boolean
-    ''' result.
+    ''' Accepts digits only, at least one. For example, "42" and "007" pass, while "", "-7", "4-2"
+    ''' and "1.5" fail. The Integer 0 or 1 converts to the Boolean result.
     ''' </summary>
     Public Shared Function IsNumeric(strVal As String) As Boolean
-        Dim _regexNonNumeric As New System.Text.RegularExpressions.Regex("[^0-9-]")
-        Dim _regexNumeric As New System.Text.RegularExpressions.Regex("^-[0-9]+$|^[0-9]+$")
+        Dim _regexNonNumeric As New System.Text.RegularExpressions.Regex("[^0-9]")
+        Dim _regexNumeric As New System.Text.RegularExpressions.Regex("^[0-9]+$")
 
         Dim _MatchNumeric As Integer
         If _regexNonNumeric.IsMatch(strVal) = True OrElse _
@@ -374,9 +372,8 @@ Partial Class preferences_default
             Case "0"
                 _Value = "otpauth://totp/" & username & "?secret=" & OTPSecretKey.Text & "&period=" & TOTPTimeStep.Text
             Case "1"
-                ' The HOTP URI also carries period from the TOTP field. The HOTP counter and
-                ' digits fields are not included.
-                _Value = "otpauth://hotp/" & username & "?secret=" & OTPSecretKey.Text & "&period=" & TOTPTimeStep.Text
+                ' The HOTP URI carries the counter field. The digits field is not included.
+                _Value = "otpauth://hotp/" & username & "?secret=" & OTPSecretKey.Text & "&counter=" & HOTPUserCounter.Text
             Case "2"
                 ' Type "2" leaves period out of the URI. OTPType_SelectedIndexChanged fixes its
                 ' time step at 30.
@@ -446,6 +443,7 @@ Partial Class preferences_default
         OTPSecretKey.TextMode = TextBoxMode.SingleLine
 
         OTPBarcode.Visible = False
+        OTPBarcode.Text = ""
     End Sub
 
     Private Sub ClearOTPSecretButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearOTPSecretButton2.Click
@@ -454,6 +452,7 @@ Partial Class preferences_default
         OTPSecretKey.TextMode = TextBoxMode.SingleLine
 
         OTPBarcode.Visible = False
+        OTPBarcode.Text = ""
 
         OTPHidden.Visible = False
         OTPVisible.Visible = True
@@ -465,6 +464,7 @@ Partial Class preferences_default
         YubiSecretKey.TextMode = TextBoxMode.SingleLine
 
         YubiKeyOTPBarcode.Visible = False
+        YubiKeyOTPBarcode.Text = ""
     End Sub
 
     Private Sub ClearYubiKeyOTPSecretButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearYubiKeyOTPSecretButton2.Click
@@ -473,6 +473,7 @@ Partial Class preferences_default
         YubiSecretKey.TextMode = TextBoxMode.SingleLine
 
         YubiKeyOTPBarcode.Visible = False
+        YubiKeyOTPBarcode.Text = ""
 
         YubikeyOTPHidden.Visible = False
         YubikeyOTPVisible.Visible = True

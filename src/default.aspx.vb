@@ -424,8 +424,9 @@ Partial Class preferences_default
             Session.Remove("OTPSecretKey")
             Session.Remove("YubiSecretKey")
 
-            ' During impersonation the PINs are masked only after being read from session. The
-            ' session copies are already gone, so only the masked text is rendered.
+            ' During impersonation the PINs and the separate password are masked only after being
+            ' read from session. The session copies are already gone, so only the masked text is
+            ' rendered.
             If Session("ImpersonatingUser") = "True" Then
                 FormsPasswordReset.Visible = False
                 RadTabStrip1.FindTabByText("Browser Extension").Enabled = False
@@ -434,6 +435,7 @@ Partial Class preferences_default
                 ' An empty PIN is left empty rather than masked.
                 If MobileAccessPin.Text <> "" Then MobileAccessPin.Text = MaskPassword(MobileAccessPin.Text)
                 If ScramblePadPin.Text <> "" Then ScramblePadPin.Text = MaskPassword(ScramblePadPin.Text)
+                If SeparatePassword.Attributes("value") <> "" Then SeparatePassword.Attributes("value") = MaskPassword(SeparatePassword.Attributes("value"))
             End If
 
 

@@ -116,10 +116,9 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control5() As System.Web.UI.LiteralControl
-            ' Text in a literal is not rewritten by the server. These root-relative script paths
-            ' are resolved by the browser from the site root, unlike the "~/" hrefs on the
-            ' HtmlLink controls, which resolve from the application root.
-            Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/jquery-1.12.4.min.js""></script>" & vbCrLf & "<script type=""text/javascript"" src=""/App_JScript/cs_library-8692.min.js""></script>" & vbCrLf & "    ")
+            ' Text in a literal is not rewritten by the server, so the script paths are resolved
+            ' here from the application root, as the "~/" hrefs on the HtmlLink controls are.
+            Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & "<script type=""text/javascript"" src=""" & Me.ResolveUrl("~/App_JScript/jquery-1.12.4.min.js") & """></script>" & vbCrLf & "<script type=""text/javascript"" src=""" & Me.ResolveUrl("~/App_JScript/cs_library-8692.min.js") & """></script>" & vbCrLf & "    ")
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 586, 172, True})
             Return __ctrl
         End Function

@@ -121,6 +121,8 @@ Public Class JobTests
         page.PostBack("OTPType")
         Xunit.Assert.True(page.IsDisabled("TOTPTimeStep"))
         Xunit.Assert.False(page.IsDisabled("HOTPUserCounter"))
+        page.Click("GenerateOTPSecretButton")
+        Xunit.Assert.Equal("otpauth://hotp/Passwordstate-CORP-ajones?secret=" & page.Fields("OTPSecretKey") & "&counter=0", page.BarcodeText("OTPBarcode"))
 
         page.Fields("OTPType") = "0"
         page.Click("GenerateOTPSecretButton")
@@ -130,6 +132,12 @@ Public Class JobTests
 
         page.PostBack("SaveButton")
         Xunit.Assert.Equal(secret, UserValue(Ajones, "otp_secret_key"))
+
+        ' A stored counter-based secret: its QR code carries the counter.
+        Passwordstate.Database.Execute("UPDATE users SET otp_type = '1', hotp_user_counter = '7' WHERE user_id = @UserID", "UserID", Ajones)
+        page = PageClient.Open(Ajones)
+        page.Click("ShowOTPSecretButton")
+        Xunit.Assert.Equal("otpauth://hotp/Passwordstate-CORP-ajones?secret=" & secret & "&counter=7", page.BarcodeText("OTPBarcode"))
     End Sub
 
     <Xunit.Fact>

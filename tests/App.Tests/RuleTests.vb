@@ -103,13 +103,25 @@ Public Class RuleTests
         page.PostBack("SaveButton")
         Xunit.Assert.Contains("alert(""The Password you specified does not meet the criteria", page.Html)
         Xunit.Assert.DoesNotContain("PreferencesSaved('", page.Html)
+        page.Fields("Password") = "Abc123"
+        page.Fields("ConfirmPassword") = "Abc123"
+        page.PostBack("SaveCloseButton")
+        Xunit.Assert.Contains("alert(""The Password you specified does not meet the criteria", page.Html)
+        Xunit.Assert.DoesNotContain("PreferencesSaved('", page.Html)
+        Xunit.Assert.Equal("Welcome#2024a", UserValue("bsmith", "forms_password"))
 
-        ' Used before: refused, while the other preferences are saved.
+        ' Used before: refused, and nothing is saved.
         page.Fields("Password") = "Welcome#2024a"
         page.Fields("ConfirmPassword") = "Welcome#2024a"
         page.PostBack("SaveButton")
         Xunit.Assert.Contains("alert(""The Password could not be reset as this Password has been used previously.", page.Html)
+        Xunit.Assert.DoesNotContain("PreferencesSaved('", page.Html)
         Xunit.Assert.Equal("Welcome#2024a", UserValue("bsmith", "forms_password_history"))
+        Xunit.Assert.Equal("1000", UserValue("bsmith", "nav_tree_node_limit"))
+
+        ' No new password: the password is kept and the preferences are saved.
+        page.PostBack("SaveButton")
+        Xunit.Assert.Contains("PreferencesSaved('False');", page.Html)
         Xunit.Assert.Equal("42", UserValue("bsmith", "nav_tree_node_limit"))
     End Sub
 
