@@ -1,8 +1,9 @@
 ' Stand-in for the AJAX Control Toolkit's PasswordStrength extender, which no registry here
-' serves, written from the page's calls: src/ASP/default.4.aspx.vb builds it on the Password box
-' and src/*.vb hands it the password strength policy. It renders a plain script (no other script
-' needed) that rates the box as the user types, with the same score as the library's
-' Password.getPasswordStrength, and says in the help label what the password still lacks.
+' serves, written from the page's calls: src/ASP/Default.aspx.AuthenticationOption.vb builds it
+' on the Password box and src/*.vb hands it the password strength policy. It renders a plain
+' script (no other script needed) that rates the box as the user types, with the same score as
+' the library's Password.getPasswordStrength, and says in the help label what the password still
+' lacks.
 Namespace AjaxControlToolkit
 
     ''' <summary>Where the strength text shows beside the target box: the one place the page uses.</summary>
