@@ -46,10 +46,10 @@ Partial Public Class preferences_default
             OTPBarcode.Text = URL
             ' These QR settings are repeated for the YubiKey and Google barcodes. Version 6 fixes
             ' the symbol size, so keep all three the same.
-            OTPBarcode.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.Medium
-            OTPBarcode.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Auto
+            OTPBarcode.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.M
+            OTPBarcode.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Byte
             OTPBarcode.QRCodeSettings.Version = 6
-            OTPBarcode.OutputType = Telerik.Web.UI.BarcodeOutputType.Html
+            OTPBarcode.OutputType = Telerik.Web.UI.BarcodeOutputType.SVG_VML
             OTPBarcode.QRCodeSettings.DotSize = 5
 
             If Session("Hide2FASecrets") = "True" Then
@@ -111,10 +111,10 @@ Partial Public Class preferences_default
             End Select
 
             YubiKeyOTPBarcode.Text = URL
-            YubiKeyOTPBarcode.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.Medium
-            YubiKeyOTPBarcode.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Auto
+            YubiKeyOTPBarcode.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.M
+            YubiKeyOTPBarcode.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Byte
             YubiKeyOTPBarcode.QRCodeSettings.Version = 6
-            YubiKeyOTPBarcode.OutputType = Telerik.Web.UI.BarcodeOutputType.Html
+            YubiKeyOTPBarcode.OutputType = Telerik.Web.UI.BarcodeOutputType.SVG_VML
             YubiKeyOTPBarcode.QRCodeSettings.DotSize = 5
 
 
@@ -185,10 +185,10 @@ Partial Public Class preferences_default
             URL = String.Format("otpauth://totp/{0}?secret={1}", UserName, HiddenGoogleSecretKey.Text)
 
             RadBarcode1.Text = URL
-            RadBarcode1.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.Medium
-            RadBarcode1.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Auto
+            RadBarcode1.QRCodeSettings.ErrorCorrectionLevel = Telerik.Web.UI.Barcode.Modes.ErrorCorrectionLevel.M
+            RadBarcode1.QRCodeSettings.Mode = Telerik.Web.UI.Barcode.Modes.CodeMode.Byte
             RadBarcode1.QRCodeSettings.Version = 6
-            RadBarcode1.OutputType = Telerik.Web.UI.BarcodeOutputType.Html
+            RadBarcode1.OutputType = Telerik.Web.UI.BarcodeOutputType.SVG_VML
             RadBarcode1.QRCodeSettings.DotSize = 5
 
             Dim intStart As Integer = RadBarcode1.Text.IndexOf("?")

@@ -1,17 +1,15 @@
 ' Stand-in for the commercial control suite's RadBarcode, written from the page's calls: Text drawn
-' as a QR code that the QRCoder package encodes, as HTML blocks or inline SVG.
+' as a QR code that the QRCoder package encodes, as inline SVG.
 Namespace Telerik.Web.UI.Barcode.Modes
 
-    ''' <summary>QR error correction level. The page names the 15% level both M and Medium.</summary>
+    ''' <summary>QR error correction level: M, the 15% level.</summary>
     Public Enum ErrorCorrectionLevel
         M = 0
-        Medium = M
     End Enum
 
     ''' <summary>The QR encoding mode asked for; QRCoder picks the mode the text needs.</summary>
     Public Enum CodeMode
-        Auto = 0
-        [Byte] = 1
+        [Byte] = 0
     End Enum
 
 End Namespace
@@ -41,7 +39,7 @@ Namespace Telerik.Web.UI.Barcode
         Public Property Mode As Modes.CodeMode
             Get
                 Dim value As Object = _state("QR.Mode")
-                If value Is Nothing Then Return Modes.CodeMode.Auto
+                If value Is Nothing Then Return Modes.CodeMode.Byte
                 Return CType(value, Modes.CodeMode)
             End Get
             Set(value As Modes.CodeMode)
@@ -84,14 +82,13 @@ Namespace Telerik.Web.UI
     End Enum
 
     Public Enum BarcodeOutputType
-        Html = 0
-        SVG_VML = 1
+        SVG_VML = 0
     End Enum
 
     ''' <summary>
-    ''' A div (Width, Height and the style attribute apply) holding Text as a QR code: blocks of
-    ''' DotSize-pixel modules for Html, an inline &lt;svg&gt; for SVG_VML. The code carries a
-    ''' white quiet zone of four modules; nothing is drawn when Text is empty.
+    ''' A div (Width, Height and the style attribute apply) holding Text as a QR code, an inline
+    ''' &lt;svg&gt; of DotSize-pixel modules. The code carries a white quiet zone of four modules;
+    ''' nothing is drawn when Text is empty.
     ''' </summary>
     Public Class RadBarcode
         Inherits RadWebControl
@@ -152,54 +149,11 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
-        Private Const HtmlStyle As String =
-            "<style type=""text/css"">" & vbLf &
-            ".rbQRCode { display: inline-block; background-color: #fff; line-height: 0; }" & vbLf &
-            ".rbQRCode div { white-space: nowrap; font-size: 0; }" & vbLf &
-            ".rbQRCode span { display: inline-block; height: 100%; vertical-align: top; background-color: #000; }" & vbLf &
-            "</style>" & vbLf
-
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            If Page IsNot Nothing AndAlso OutputType = BarcodeOutputType.Html AndAlso Text <> "" Then
-                Page.ClientScript.RegisterClientScriptBlock(GetType(RadBarcode), "RadBarcode_Style", HtmlStyle, False)
-            End If
-        End Sub
-
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             If Text = "" Then Return
             Dim matrix As List(Of System.Collections.BitArray) = Encode()
             Dim dot As Integer = Math.Max(1, QRCodeSettings.DotSize)
-            If OutputType = BarcodeOutputType.SVG_VML Then
-                RenderSvg(writer, matrix, dot)
-            Else
-                RenderHtml(writer, matrix, dot)
-            End If
-        End Sub
-
-        ''' <summary>One div per module row; each run of dark modules is a span, placed by its left margin.</summary>
-        Private Shared Sub RenderHtml(writer As HtmlTextWriter, matrix As List(Of System.Collections.BitArray), dot As Integer)
-            Dim size As Integer = matrix.Count
-            writer.Write("<div class=""rbQRCode"" style=""width:" & (size * dot) & "px;height:" & (size * dot) & "px"">")
-            For Each row As System.Collections.BitArray In matrix
-                writer.Write("<div style=""height:" & dot & "px"">")
-                Dim x As Integer = 0
-                Dim lastEnd As Integer = 0
-                While x < row.Length
-                    If row(x) Then
-                        Dim start As Integer = x
-                        While x < row.Length AndAlso row(x)
-                            x += 1
-                        End While
-                        writer.Write("<span style=""margin-left:" & ((start - lastEnd) * dot) & "px;width:" & ((x - start) * dot) & "px""></span>")
-                        lastEnd = x
-                    Else
-                        x += 1
-                    End If
-                End While
-                writer.Write("</div>")
-            Next
-            writer.Write("</div>")
+            RenderSvg(writer, matrix, dot)
         End Sub
 
         ''' <summary>An inline svg: a white square and one path of dark runs, in module units.</summary>

@@ -82,8 +82,8 @@ Public Class PageClient
     End Function
 
     ''' <summary>
-    ''' The text of the QR code shown in the element with that id (its svg or its Html rows), read
-    ''' back with a QR decoder; Nothing when none is shown.
+    ''' The text of the QR code shown in the element with that id (its svg), read back with a QR
+    ''' decoder; Nothing when none is shown.
     ''' </summary>
     Public Function BarcodeText(ByVal Id As String) As String
         Dim opts = System.Text.RegularExpressions.RegexOptions.Singleline
@@ -93,24 +93,10 @@ Public Class PageClient
         ' Runs of dark modules: x, y and width, in modules.
         Dim runs As New List(Of Integer())
         Dim svg = System.Text.RegularExpressions.Regex.Match(rest, "^[^>]*>\s*<svg[^>]*>.*?\bd=""([^""]*)""", opts)
-        If svg.Success Then
-            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(svg.Groups(1).Value, "M(\d+) (\d+)h(\d+)")
-                runs.Add({CInt(m.Groups(1).Value), CInt(m.Groups(2).Value), CInt(m.Groups(3).Value)})
-            Next
-        Else
-            Dim code = System.Text.RegularExpressions.Regex.Match(rest, "^[^>]*>\s*<div class=""rbQRCode""[^>]*>(.*?)</div></div>", opts)
-            If Not code.Success Then Return Nothing
-            Dim rows = System.Text.RegularExpressions.Regex.Matches(code.Groups(1).Value & "</div>", "<div style=""height:(\d+)px"">(.*?)</div>", opts)
-            For y = 0 To rows.Count - 1
-                Dim dot = CInt(rows(y).Groups(1).Value)
-                Dim x = 0
-                For Each span As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(rows(y).Groups(2).Value, "margin-left:(\d+)px;width:(\d+)px")
-                    x += CInt(span.Groups(1).Value) \ dot
-                    runs.Add({x, y, CInt(span.Groups(2).Value) \ dot})
-                    x += CInt(span.Groups(2).Value) \ dot
-                Next
-            Next
-        End If
+        If Not svg.Success Then Return Nothing
+        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(svg.Groups(1).Value, "M(\d+) (\d+)h(\d+)")
+            runs.Add({CInt(m.Groups(1).Value), CInt(m.Groups(2).Value), CInt(m.Groups(3).Value)})
+        Next
         ' The symbol without its quiet zone: from the first dark module to the last.
         Dim left = runs.Min(Function(r) r(0))
         Dim top = runs.Min(Function(r) r(1))
