@@ -32,7 +32,7 @@ Partial Public Class preferences_default
             ' hyphen in the label, so "a\b" gives "Passwordstate-a-b".
             UserName = UserName.Replace("\", "-")
 
-            Select Case CStr(OTPType.SelectedValue)
+            Select Case OTPType.SelectedValue
                 Case "0" ' TOTP
                     ' The label is the account name shown in the authenticator app. The period is
                     ' read from the text box, which was loaded from session just above.
@@ -103,7 +103,7 @@ Partial Public Class preferences_default
 
             UserName = UserName.Replace("\", "-")
 
-            Select Case CStr(YubiType.SelectedValue)
+            Select Case YubiType.SelectedValue
                 Case "1" ' Time Based
                     URL = String.Format("otpauth://totp/{0}?secret={1}&period={2}", UserName, Session("YubiSecretKey"), YubiTOTPTimeStep.Text)
                 Case "2" ' Event Based
@@ -172,7 +172,6 @@ Partial Public Class preferences_default
             GoogleOTPHidden.Visible = False
             GoogleOTPVisible.Visible = True
         Else
-            Dim objGoogleTOTP = New TwoFactor.GoogleTOTP
             Dim UserName As String = "Passwordstate-" & Session("UserID")
             Dim URL As String
 
@@ -216,7 +215,7 @@ Partial Public Class preferences_default
     Public Sub HideSelectedAuthenticationOptions()
         Dim HideAuthenticationOptions As Object
         Dim Options As String()
-        Dim Option1 As String
+        Dim OptionCode As String
 
         ' The setting is a colon-separated list of option codes, and an empty value hides nothing.
         ' For example "2:4" hides items 11 and 12 (DUO) and 9 and 10 (Google).
@@ -225,10 +224,10 @@ Partial Public Class preferences_default
             Options = HideAuthenticationOptions.Split(New Char() {":"c})
 
             For j As Integer = 0 To Options.Count - 1
-                Option1 = Options(j).ToString
+                OptionCode = Options(j)
                 ' Each entry is compared against integer cases, so every entry must be numeric. A
                 ' non-numeric entry fails the conversion.
-                Select Case Option1
+                Select Case OptionCode
                     Case 0 ' Passwordstate
                         ' One code maps to one or two list item values. The null checks let a code
                         ' whose items are not in the list be skipped.
@@ -326,13 +325,13 @@ Partial Public Class preferences_default
         Dim Value As String()
         ' A menu item value has the form "<id>¿<url>". Index 0 must parse as an integer, and index
         ' 1 is the URL, for example "12¿site".
-        Value = CStr(e.Item.Value).Split(CType("¿", Char))
+        Value = e.Item.Value.Split("¿"c)
 
         ' Matching is on the display text, so renaming the menu item to anything other than
         ' "Delete" stops it from deleting.
         Select Case e.Item.Text
             Case "Delete"
-                Passwordstate.BrowserExtension.DeleteIgnoredURL(CInt(Value(0)), CStr(Value(1)))
+                Passwordstate.BrowserExtension.DeleteIgnoredURL(CInt(Value(0)), Value(1))
                 ' Rebind raises NeedDataSource, which queries the list again.
                 RadGrid1.Rebind()
         End Select
@@ -380,11 +379,9 @@ Partial Public Class preferences_default
     ''' </summary>
     Function FormsPasswordComplianceCheck() As Boolean
         Dim PwdStrengthResults As Integer
-        Dim StrengthFeedback As String
         Dim PasswordStrengthCompliance As Integer
-        Dim ComplianceMandatory As Boolean = True
+        Dim Compliant As Boolean = True
         PwdStrengthResults = 0
-        StrengthFeedback = ""
         PasswordStrengthCompliance = 0
 
         ' ToString needs this session entry to be set. A missing entry throws here.
@@ -393,11 +390,11 @@ Partial Public Class preferences_default
             PasswordStrengthCompliance = Session("PasswordStrengthCompliance")
 
             If PwdStrengthResults < PasswordStrengthCompliance Then
-                ComplianceMandatory = False
+                Compliant = False
             End If
         End If
 
-        Return ComplianceMandatory
+        Return Compliant
     End Function
 
     Protected Sub SaveCloseButton_Click(sender As Object, e As EventArgs) Handles SaveCloseButton.Click
@@ -448,7 +445,6 @@ Partial Public Class preferences_default
                 Session("RadFilter_SearchTerm") = ""
             End If
 
-            HomePasswordListID = ""
             HomePasswordListID = Session("HP_PasswordListID")
             SavedSuccessfully = True
 
@@ -485,7 +481,7 @@ Partial Public Class preferences_default
 
                 ' Concatenating the Boolean gives text such as "PreferencesSaved('True');".
                 PreferencesSaved = "PreferencesSaved(" & "'" & Redirect & "'" & ");"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", PreferencesSaved.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", PreferencesSaved, True)
             End If
         End If
     End Sub
@@ -499,7 +495,6 @@ Partial Public Class preferences_default
         Dim HasSavedOTPSuccessfully As Boolean
         Dim HasSavedYubiSuccessfully As Boolean = True
         Dim SecretToBeSaved As String = ""
-        Dim Result As Boolean
 
         HasSavedOTPSuccessfully = True
 
@@ -563,8 +558,7 @@ Partial Public Class preferences_default
             SavedSuccessfully = False
         End If
 
-        Result = SavedSuccessfully
-        Return Result
+        Return SavedSuccessfully
     End Function
 
 End Class

@@ -16,31 +16,31 @@ Partial Class preferences_default
     Inherits System.Web.UI.Page
 
     Public Function SaveFormsPassword() As Boolean
-        Dim _Password As String
+        Dim _PasswordHistory As String
         Dim _ReturnValue As Boolean = True
 
         Dim _CurrentPasswordStrengthValue As Integer = Passwordstate.Password.getPasswordStrength(Password.Text, Session("CalculationWeightings"), Session("PreferredPasswordLength"), Session("MinimumLowerCaseCharacters"), Session("MinimumNumericCharacters"), Session("MinimumSymbolCharacters"), Session("MinimumUpperCaseCharacters"), Session("RequiresUpperAndLowerCase"))
 
-        Dim _FormsPasswordNotUsed As Boolean = False
-        _Password = Passwordstate.User.QueryFormsPasswordHistory(Session("UserID"))
+        Dim _FormsPasswordUsed As Boolean = False
+        _PasswordHistory = Passwordstate.User.QueryFormsPasswordHistory(Session("UserID"))
 
         ' The history comes back as one string with entries separated by "¿". The new password is
         ' compared with each entry exactly, so case counts.
-        Dim _Array() As String = _Password.Split("¿")
+        Dim _Array() As String = _PasswordHistory.Split("¿")
         For Each _PasswordItem As String In _Array
-            ' The flag turns True when the new password matches any earlier one. Despite its name,
-            ' True means the password was used before and must be refused.
+            ' The flag turns True when the new password matches any earlier one: it was used
+            ' before and must be refused.
             If _PasswordItem = Password.Text Then
-                _FormsPasswordNotUsed = True
+                _FormsPasswordUsed = True
             End If
         Next
 
         ' is the password unique??
-        If _FormsPasswordNotUsed = False Then
+        If _FormsPasswordUsed = False Then
             ' The strength score is computed before this point from the policy values in Session.
             ' QueryPasswordStrengthPolicy must have run in this session first, or the score is
             ' worked out from empty values.
-            Passwordstate.User.ResetUserPassword(Password.Text, _Password, _CurrentPasswordStrengthValue)
+            Passwordstate.User.ResetUserPassword(Password.Text, _PasswordHistory, _CurrentPasswordStrengthValue)
             _ReturnValue = True
         Else
             _ReturnValue = False
@@ -52,15 +52,14 @@ Partial Class preferences_default
     End Function
 
     Public Sub QueryPasswordStrengthPolicy(ByVal PasswordStrengthPolicyID As Integer)
-        Dim _DisplayMasterPasswordQuestion As String = ""
-        Dim _dt As New DataTable
+        Dim _dt As DataTable
 
         Dim _Array(0) As String
         _Array(0) = PasswordStrengthPolicyID
         _dt = Passwordstate.PasswordStrengthPolicy.QueryPasswordStrengthPolicy(_Array)
 
         If _dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod.Name
             ' The False argument lets the request keep running after the redirect. With no rows
             ' the loop below does nothing, and the Session policy values keep whatever they held
             ' before.
@@ -95,18 +94,13 @@ Partial Class preferences_default
     End Sub
 
     Protected Sub GeneratePinButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles GeneratePinButton.Click
-        Dim _Password As String = ""
-
         ' Min and max length are both the session value, so the PIN always has exactly that many
         ' characters.
-        _Password = Passwordstate.RandomPassword.Generate(True, False, Session("ScramblePadMinPinLength"), Session("ScramblePadMinPinLength"), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, "")
-        ScramblePadPin.Text = _Password
+        ScramblePadPin.Text = Passwordstate.RandomPassword.Generate(True, False, Session("ScramblePadMinPinLength"), Session("ScramblePadMinPinLength"), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, "")
     End Sub
 
     Protected Sub GenerateMobilePinButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles GenerateMobilePinButton.Click
-        Dim _Password As String = ""
-        _Password = Passwordstate.RandomPassword.Generate(True, False, Session("MobileAccessPinCodeLength"), Session("MobileAccessPinCodeLength"), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, "")
-        MobileAccessPin.Text = _Password
+        MobileAccessPin.Text = Passwordstate.RandomPassword.Generate(True, False, Session("MobileAccessPinCodeLength"), Session("MobileAccessPinCodeLength"), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D", 0, "", False, "")
     End Sub
 
     Public Sub PopulateLocaleCombobox()
@@ -227,18 +221,18 @@ Partial Class preferences_default
 
     ''' <summary>
     ''' Accepts digits only, at least one. For example, "42" and "007" pass, while "", "-7", "4-2"
-    ''' and "1.5" fail. The Integer 0 or 1 converts to the Boolean result.
+    ''' and "1.5" fail.
     ''' </summary>
     Public Shared Function IsNumeric(strVal As String) As Boolean
         Dim _regexNonNumeric As New System.Text.RegularExpressions.Regex("[^0-9]")
         Dim _regexNumeric As New System.Text.RegularExpressions.Regex("^[0-9]+$")
 
-        Dim _MatchNumeric As Integer
+        Dim _MatchNumeric As Boolean
         If _regexNonNumeric.IsMatch(strVal) = True OrElse _
         _regexNumeric.IsMatch(strVal) = False Then
-            _MatchNumeric = 0
+            _MatchNumeric = False
         Else
-            _MatchNumeric = 1
+            _MatchNumeric = True
         End If
 
         Return _MatchNumeric

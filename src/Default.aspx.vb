@@ -240,69 +240,69 @@ Partial Class preferences_default
             ' The policy string is split on "¿", and a non-empty field means an account policy
             ' locks that setting. Fields 0-7, 14 and 21-34 are read directly, so the string must
             ' hold at least 35 fields (34 separators) or indexing throws.
-            Dim array2() As String = HttpContext.Current.Session("UserAccountPolicyValues").ToString().Split("¿")
+            Dim PolicyValues() As String = HttpContext.Current.Session("UserAccountPolicyValues").ToString().Split("¿")
 
             Dim PolicyInPlace As Boolean = False
 
-            If array2(0) <> "" Then
+            If PolicyValues(0) <> "" Then
                 RadioButtonList1.Enabled = False
                 PasswordVisibilityAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(1) <> "" Then
+            If PolicyValues(1) <> "" Then
                 AutoGenerateRadio.Enabled = False
                 AutoGeneratePasswordAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(2) <> "" Then
+            If PolicyValues(2) <> "" Then
                 EnableSearchStickiness.Enabled = False
                 EnableSearchStickinessAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(3) <> "" Then
+            If PolicyValues(3) <> "" Then
                 ShowActionsToolbar.Enabled = False
                 ShowActionsToolbarAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(4) <> "" Then
+            If PolicyValues(4) <> "" Then
                 LocaleComboBox.Enabled = False
                 LocaleAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(5) <> "" Then
+            If PolicyValues(5) <> "" Then
                 AuthenticationOption.Enabled = False
                 AuthenticationOptionAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(6) <> "" Then
+            If PolicyValues(6) <> "" Then
                 BasePalettePreview.Enabled = False
                 BaseColorPalette.Enabled = False
                 ColorThemeAlert1.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(7) <> "" Then
+            If PolicyValues(7) <> "" Then
                 BackgroundPalettePreview.Enabled = False
                 BackgroundColorPalette.Enabled = False
                 ColorThemeAlert2.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(14) <> "" Then
+            If PolicyValues(14) <> "" Then
                 SortPasswordListGrids.Enabled = False
                 SortPasswordListGridsAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(21) <> "" Then
+            If PolicyValues(21) <> "" Then
                 SortHomeFolderGrids.Enabled = False
                 SortHomeFolderGridsAlert.Visible = True
                 PolicyInPlace = True
             End If
 
-            If array2(22) <> "" Then
+            If PolicyValues(22) <> "" Then
                 MobileHomePage.Enabled = False
                 MobileHomePageAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(23) <> "" Then
+            If PolicyValues(23) <> "" Then
                 MobileMaxRecords.Enabled = False
                 MobileMaxRecordsAlert.Visible = True
                 PolicyInPlace = True
@@ -312,48 +312,48 @@ Partial Class preferences_default
             ' Fields 24 and 25 are flags, and their values sit in fields 26 and 27. The policy
             ' value is written into session so that the unconditional reselect further down picks
             ' the same value, whether or not a policy applies.
-            If array2(24) <> "" Then
+            If PolicyValues(24) <> "" Then
                 ' Field 26 is only applied when field 24 is non-empty.
-                Session("DefaultPasswordListTemplate") = array2(26)
+                Session("DefaultPasswordListTemplate") = PolicyValues(26)
                 DefaultPasswordListTemplateAlert.Visible = True
                 PolicyInPlace = True
                 DefaultPasswordListTemplate.SelectedValue = Session("DefaultPasswordListTemplate")
                 DefaultPasswordListTemplate.Enabled = False
             End If
-            If array2(25) <> "" Then
+            If PolicyValues(25) <> "" Then
                 ' Field 27 is only applied when field 25 is non-empty.
-                Session("DefaultPasswordListTemplatePermissions") = array2(27)
+                Session("DefaultPasswordListTemplatePermissions") = PolicyValues(27)
                 DefaultPasswordListTemplatePermissionsAlert.Visible = True
                 PolicyInPlace = True
                 DefaultPasswordListTemplatePermissions.SelectedValue = Session("DefaultPasswordListTemplatePermissions")
                 DefaultPasswordListTemplatePermissions.Enabled = False
             End If
-            If array2(29) <> "" Then
+            If PolicyValues(29) <> "" Then
                 CollapseTree.Enabled = False
                 NavTreeDefaultsAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(30) <> "" Then
+            If PolicyValues(30) <> "" Then
                 HideNodes.Enabled = False
                 NavTreeDefaultsAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(31) <> "" Then
+            If PolicyValues(31) <> "" Then
                 NavTreeNodeLimit.Enabled = False
                 NavTreeNodeLimitAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(32) <> "" Then
+            If PolicyValues(32) <> "" Then
                 PasswordsLoadOnDemand.Enabled = False
                 PasswordsLoadOnDemandAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(33) <> "" Then
+            If PolicyValues(33) <> "" Then
                 HostsNavTreeNodeLimit.Enabled = False
                 HostsNavTreeNodeLimitAlert.Visible = True
                 PolicyInPlace = True
             End If
-            If array2(34) <> "" Then
+            If PolicyValues(34) <> "" Then
                 HostsLoadOnDemand.Enabled = False
                 HostsLoadOnDemandAlert.Visible = True
                 PolicyInPlace = True

@@ -17,7 +17,7 @@ Namespace Passwordstate
             If _Session("UserID") IsNot Nothing Then _UserID = _Session("UserID").ToString()
 
             If _UserID = "" OrElse Database.Scalar("SELECT count(*) FROM users WHERE user_id = @UserID", "UserID", _UserID) = 0 Then
-                _Session("FunctionCall") = "Page = " & PageURL & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString()
+                _Session("FunctionCall") = "Page = " & PageURL & ", Method = " & System.Reflection.MethodInfo.GetCurrentMethod.Name
                 System.Web.HttpContext.Current.Response.Redirect("/error/recordnotfound.aspx", False)
             End If
         End Sub
