@@ -138,9 +138,9 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control166() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Do not sort by default"
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).Font.Italic = True
+        __ctrl.Font.Italic = True
         __ctrl.Value = ""
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 27776, 85, False})
         Return __ctrl
@@ -149,10 +149,10 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control167() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = ""
         __ctrl.IsSeparator = True
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).CssClass = "BaseColor"
+        __ctrl.CssClass = "BaseColor"
         DirectCast(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 10px !important;")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 27903, 108, False})
         Return __ctrl
@@ -161,7 +161,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control168() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Title"
         __ctrl.Value = "Title"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28053, 54, False})
@@ -171,7 +171,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control169() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "UserName"
         __ctrl.Value = "UserName"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28149, 60, False})
@@ -181,7 +181,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control170() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Description"
         __ctrl.Value = "Description"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28251, 66, False})
@@ -191,7 +191,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control171() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "URL"
         __ctrl.Value = "URL"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28359, 50, False})
@@ -201,7 +201,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control172() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "ExpiryDate"
         __ctrl.Value = "ExpiryDate"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28451, 64, False})
@@ -211,7 +211,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control173() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField1"
         __ctrl.Value = "GenericField1"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28557, 70, False})
@@ -221,7 +221,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control174() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField2"
         __ctrl.Value = "GenericField2"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28669, 70, False})
@@ -231,7 +231,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control175() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField3"
         __ctrl.Value = "GenericField3"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28781, 70, False})
@@ -241,7 +241,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control176() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField4"
         __ctrl.Value = "GenericField4"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 28893, 70, False})
@@ -251,7 +251,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control177() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField5"
         __ctrl.Value = "GenericField5"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29005, 70, False})
@@ -261,7 +261,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control178() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField6"
         __ctrl.Value = "GenericField6"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29117, 70, False})
@@ -271,7 +271,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control179() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField7"
         __ctrl.Value = "GenericField7"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29229, 70, False})
@@ -281,7 +281,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control180() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField8"
         __ctrl.Value = "GenericField8"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29341, 70, False})
@@ -291,7 +291,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control181() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField9"
         __ctrl.Value = "GenericField9"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29453, 70, False})
@@ -301,7 +301,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control182() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "GenericField10"
         __ctrl.Value = "GenericField10"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29565, 72, False})
@@ -333,12 +333,12 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlSortPasswordListGrids() As Global.Telerik.Web.UI.RadComboBox
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBox()
         Me.SortPasswordListGrids = __ctrl
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ID = "SortPasswordListGrids"
-        DirectCast(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
-        DirectCast(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Width = New Global.System.Web.UI.WebControls.Unit(420.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "SortPasswordListGrids"
+        __ctrl.Skin = "Metro"
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(420.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.AutoPostBack = True
-        DirectCast(__ctrl, Global.Telerik.Web.UI.ControlItemContainer).CausesValidation = False
+        __ctrl.CausesValidation = False
         __ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         DirectCast(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         Me.__BuildControl__control165(__ctrl.Items)
@@ -395,9 +395,9 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control187() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Do not sort by default"
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).Font.Italic = True
+        __ctrl.Font.Italic = True
         __ctrl.Value = ""
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30560, 85, False})
         Return __ctrl
@@ -406,10 +406,10 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control188() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = ""
         __ctrl.IsSeparator = True
-        DirectCast(__ctrl, Global.System.Web.UI.WebControls.WebControl).CssClass = "BaseColor"
+        __ctrl.CssClass = "BaseColor"
         DirectCast(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 10px !important;")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30687, 108, False})
         Return __ctrl
@@ -418,7 +418,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control189() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Title"
         __ctrl.Value = "Title"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30837, 54, False})
@@ -428,7 +428,7 @@ Partial Public Class preferences_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control190() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As New Global.Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "UserName"
         __ctrl.Value = "UserName"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30933, 60, False})

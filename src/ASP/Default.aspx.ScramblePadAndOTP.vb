@@ -143,7 +143,7 @@ Partial Public Class preferences_default_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control516() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem = New Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "Time-Based"
         ctrl.Value = "0"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 79724, 55, False})
@@ -153,7 +153,7 @@ Partial Public Class preferences_default_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control517() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem = New Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "Counter-Based"
         ctrl.Value = "1"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 79841, 58, False})
@@ -163,7 +163,7 @@ Partial Public Class preferences_default_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control518() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem = New Telerik.Web.UI.RadComboBoxItem()
-        DirectCast(ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "Google Authenticator compatible"
         ctrl.Value = "2"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 80013, 76, False})
@@ -184,12 +184,12 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlOTPType() As Telerik.Web.UI.RadComboBox
         Dim ctrl As Telerik.Web.UI.RadComboBox = New Telerik.Web.UI.RadComboBox()
         Me.OTPType = ctrl
-        DirectCast(ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        DirectCast(ctrl, System.Web.UI.Control).ID = "OTPType"
-        DirectCast(ctrl, Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
-        DirectCast(ctrl, Telerik.Web.UI.ControlItemContainer).CausesValidation = False
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "OTPType"
+        ctrl.Skin = "Metro"
+        ctrl.CausesValidation = False
         ctrl.AutoPostBack = True
-        DirectCast(ctrl, Telerik.Web.UI.RadDataBoundControl).Width = New System.Web.UI.WebControls.Unit(155.0R, System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.Width = New System.Web.UI.WebControls.Unit(155.0R, System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.DropDownWidth = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control515(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 79456, 779, False})
@@ -369,9 +369,9 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlClearOTPSecretButton2() As Telerik.Web.UI.RadButton
         Dim ctrl As Telerik.Web.UI.RadButton = New Telerik.Web.UI.RadButton()
         Me.ClearOTPSecretButton2 = ctrl
-        DirectCast(ctrl, Telerik.Web.UI.RadWebControl).SkinID = "Metro"
-        DirectCast(ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        DirectCast(ctrl, System.Web.UI.Control).ID = "ClearOTPSecretButton2"
+        ctrl.SkinID = "Metro"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ClearOTPSecretButton2"
         ctrl.Text = "Clear"
         ctrl.ToolTip = "Click to clear your Secret Key"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")

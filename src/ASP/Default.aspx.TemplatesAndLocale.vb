@@ -62,11 +62,11 @@ Partial Public Class preferences_default_aspx
         SortHomeFolderGrids = comboBox
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "SortHomeFolderGrids"
-        DirectCast(comboBox, RadDataBoundControl).Skin = "Metro"
+        comboBox.Skin = "Metro"
         Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        DirectCast(comboBox, RadDataBoundControl).Width = size
+        comboBox.Width = size
         comboBox.AutoPostBack = True
-        DirectCast(comboBox, ControlItemContainer).CausesValidation = False
+        comboBox.CausesValidation = False
         size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         comboBox.MaxHeight = size
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
@@ -126,7 +126,7 @@ Partial Public Class preferences_default_aspx
         Dim item As New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Do not use template"
-        DirectCast(item, WebControls.WebControl).Font.Italic = True
+        item.Font.Italic = True
         item.Value = "0"
         Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 32188, 83, False})
         Return item
@@ -138,7 +138,7 @@ Partial Public Class preferences_default_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = ""
         item.IsSeparator = True
-        DirectCast(item, WebControls.WebControl).CssClass = "BaseColor"
+        item.CssClass = "BaseColor"
         DirectCast(item, IAttributeAccessor).SetAttribute("style", "height: 10px !important;")
         Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 32313, 108, False})
         Return item
@@ -158,11 +158,11 @@ Partial Public Class preferences_default_aspx
         DefaultPasswordListTemplate = comboBox
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "DefaultPasswordListTemplate"
-        DirectCast(comboBox, RadDataBoundControl).Skin = "Metro"
+        comboBox.Skin = "Metro"
         Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        DirectCast(comboBox, RadDataBoundControl).Width = size
+        comboBox.Width = size
         comboBox.AutoPostBack = True
-        DirectCast(comboBox, ControlItemContainer).CausesValidation = False
+        comboBox.CausesValidation = False
         size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         comboBox.MaxHeight = size
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
@@ -222,7 +222,7 @@ Partial Public Class preferences_default_aspx
         Dim item As New RadComboBoxItem()
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Do not use template"
-        DirectCast(item, WebControls.WebControl).Font.Italic = True
+        item.Font.Italic = True
         item.Value = "0"
         Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 33370, 83, False})
         Return item
@@ -234,7 +234,7 @@ Partial Public Class preferences_default_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = ""
         item.IsSeparator = True
-        DirectCast(item, WebControls.WebControl).CssClass = "BaseColor"
+        item.CssClass = "BaseColor"
         DirectCast(item, IAttributeAccessor).SetAttribute("style", "height: 10px !important;")
         Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 33495, 108, False})
         Return item
@@ -254,11 +254,11 @@ Partial Public Class preferences_default_aspx
         DefaultPasswordListTemplatePermissions = comboBox
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "DefaultPasswordListTemplatePermissions"
-        DirectCast(comboBox, RadDataBoundControl).Skin = "Metro"
+        comboBox.Skin = "Metro"
         Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        DirectCast(comboBox, RadDataBoundControl).Width = size
+        comboBox.Width = size
         comboBox.AutoPostBack = True
-        DirectCast(comboBox, ControlItemContainer).CausesValidation = False
+        comboBox.CausesValidation = False
         size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         comboBox.MaxHeight = size
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
@@ -301,9 +301,9 @@ Partial Public Class preferences_default_aspx
         LocaleComboBox = comboBox
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "LocaleComboBox"
-        DirectCast(comboBox, RadDataBoundControl).Skin = "Metro"
+        comboBox.Skin = "Metro"
         Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        DirectCast(comboBox, RadDataBoundControl).Width = size
+        comboBox.Width = size
         size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         comboBox.MaxHeight = size
         comboBox.Sort = RadComboBoxSort.Ascending

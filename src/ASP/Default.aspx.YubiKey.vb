@@ -13,9 +13,9 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlClearYubiKeyOTPSecretButton2() As Global.Telerik.Web.UI.RadButton
         Dim ctrl As New Global.Telerik.Web.UI.RadButton()
         ClearYubiKeyOTPSecretButton2 = ctrl
-        CType(ctrl, Global.Telerik.Web.UI.RadWebControl).SkinID = "Metro"
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "ClearYubiKeyOTPSecretButton2"
+        ctrl.SkinID = "Metro"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ClearYubiKeyOTPSecretButton2"
         ctrl.Text = "Clear"
         ctrl.ToolTip = "Click to clear your Secret Key"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
@@ -95,9 +95,9 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlShowYubiKeySecretButton() As Global.Telerik.Web.UI.RadButton
         Dim ctrl As New Global.Telerik.Web.UI.RadButton()
         ShowYubiKeySecretButton = ctrl
-        CType(ctrl, Global.Telerik.Web.UI.RadWebControl).SkinID = "Metro"
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "ShowYubiKeySecretButton"
+        ctrl.SkinID = "Metro"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ShowYubiKeySecretButton"
         ctrl.Text = "Show"
         ctrl.ToolTip = "Click to show your Secret Key"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
@@ -116,9 +116,9 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlGenerateYubiKeyOTPSecretButton() As Global.Telerik.Web.UI.RadButton
         Dim ctrl As New Global.Telerik.Web.UI.RadButton()
         GenerateYubiKeyOTPSecretButton = ctrl
-        CType(ctrl, Global.Telerik.Web.UI.RadWebControl).SkinID = "Metro"
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "GenerateYubiKeyOTPSecretButton"
+        ctrl.SkinID = "Metro"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "GenerateYubiKeyOTPSecretButton"
         ctrl.Text = "Generate"
         ctrl.ToolTip = "Click to generate a new random Secret Key"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
@@ -137,9 +137,9 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlClearYubiKeyOTPSecretButton() As Global.Telerik.Web.UI.RadButton
         Dim ctrl As New Global.Telerik.Web.UI.RadButton()
         ClearYubiKeyOTPSecretButton = ctrl
-        CType(ctrl, Global.Telerik.Web.UI.RadWebControl).SkinID = "Metro"
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "ClearYubiKeyOTPSecretButton"
+        ctrl.SkinID = "Metro"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "ClearYubiKeyOTPSecretButton"
         ctrl.Text = "Clear"
         ctrl.ToolTip = "Click to clear your Secret Key"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
@@ -162,8 +162,8 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControlYubiKeyOTPBarcode() As Global.Telerik.Web.UI.RadBarcode
         Dim ctrl As New Global.Telerik.Web.UI.RadBarcode()
         YubiKeyOTPBarcode = ctrl
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "YubiKeyOTPBarcode"
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "YubiKeyOTPBarcode"
         ctrl.Type = Global.Telerik.Web.UI.BarcodeType.QRCode
         ctrl.Width = New Unit(220.0R, UnitType.Pixel)
         ctrl.Height = New Unit(220.0R, UnitType.Pixel)

@@ -1,5 +1,5 @@
 ' Stand-in for the commercial control suite's assembly Telerik.Web.UI, which no registry here
-' serves: the base types the page casts its controls to, written from the page's own calls.
+' serves: the base types of the page's controls, written from the page's own calls.
 Namespace Telerik.Web.UI
 
     ''' <summary>Base of the suite's plain web controls (RadButton and the like).</summary>
