@@ -416,39 +416,21 @@ Partial Public Class preferences_default_aspx
         manager.ID = "RadAjaxManager1"
         CType(manager, Global.System.Web.UI.IAttributeAccessor).SetAttribute("AsyncPostBackTimeout", "3600")
         Me.__BuildControl__control10(manager.AjaxSettings)
-        Dim traceData(4) As Object
-        traceData(0) = manager
-        traceData(1) = Nothing
-        traceData(2) = 4292
-        traceData(3) = 7814
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {manager, Nothing, 4292, 7814, False})
         Return manager
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control88() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "    <div id=""outerPageContainer"" class=""outerPageContainer"">    " & vbCrLf & vbCrLf & "        ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 12106
-        traceData(3) = 80
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 12106, 80, True})
         Return literal
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control89() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & "            <div id=""innerPageContainer"" class=""innerPageContainer"" style=""overflow: visible;"">" & vbCrLf & "                <div id=""paddingContainer"" class=""paddingContainer"">" & vbCrLf & "                <div class=""title"">" & vbCrLf & "                    ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 12286
-        traceData(3) = 226
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 12286, 226, True})
         Return literal
     End Function
 
@@ -460,39 +442,21 @@ Partial Public Class preferences_default_aspx
         image.ID = "Image1"
         image.ImageUrl = "~/images/black-preferences-16.png"
         image.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim traceData(4) As Object
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 12512
-        traceData(3) = 107
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 12512, 107, False})
         Return image
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control90() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl("&nbsp;Preferences</div>" & vbCrLf & "                <div class=""line"" style=""width: 150px;"">" & vbCrLf & "                </div>" & vbCrLf & "                <br />" & vbCrLf & "                To modify your preferences for Passwordstate, please make changes in the relevant tabs below, then click on the 'Save' button." & vbCrLf & "                <br /><br />" & vbCrLf & vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 12619
-        traceData(3) = 323
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 12619, 323, True})
         Return literal
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control91() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & "                    ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 13006
-        traceData(3) = 22
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 13006, 22, True})
         Return literal
     End Function
 
@@ -504,26 +468,14 @@ Partial Public Class preferences_default_aspx
         image.ID = "Image2"
         image.ImageUrl = "~/images/red-info-16.png"
         image.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsBottom
-        Dim traceData(4) As Object
-        traceData(0) = image
-        traceData(1) = Nothing
-        traceData(2) = 13028
-        traceData(3) = 99
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 13028, 99, False})
         Return image
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control92() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & "                    &nbsp;Please note your Security Administrators of Passwordstate have set various preferences for you via a User Account Policy, which cannot be changed. These disabled <br />options will have a Red flag displayed next to them." & vbCrLf & "                    <br /><br />" & vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 13127
-        traceData(3) = 300
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 13127, 300, True})
         Return literal
     End Function
 
@@ -542,26 +494,14 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(flagImage)
         noticeLiteral = Me.__BuildControl__control92()
         parser.AddParsedSubObject(noticeLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = container
-        traceData(1) = Nothing
-        traceData(2) = 12942
-        traceData(3) = 491
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {container, Nothing, 12942, 491, False})
         Return container
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control93() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                 ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 13433
-        traceData(3) = 21
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 13433, 21, True})
         Return literal
     End Function
 End Class

@@ -8,7 +8,6 @@ Partial Public Class preferences_default_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadBarcode1() As Global.Telerik.Web.UI.RadBarcode
-        Dim result As Global.Telerik.Web.UI.RadBarcode
         Dim ctrl As Global.Telerik.Web.UI.RadBarcode = New Global.Telerik.Web.UI.RadBarcode()
         RadBarcode1 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -18,35 +17,19 @@ Partial Public Class preferences_default_aspx
         ctrl.Height = New Global.System.Web.UI.WebControls.Unit(220.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: -7px;")
         __BuildControl__control591(ctrl.QRCodeSettings)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 104828
-        traceData(3) = 160
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 104828, 160, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control592() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>                                        " & vbCrLf & "                                                </tr>" & vbCrLf & "                                            </table>" & vbCrLf & "                                            ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 104988
-        traceData(3) = 254
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 104988, 254, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGoogleOTPVisible() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         GoogleOTPVisible = ctrl
         ctrl.ID = "GoogleOTPVisible"
@@ -75,35 +58,19 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(barcodeCtrl)
         Dim literalEnd As Global.System.Web.UI.LiteralControl = __BuildControl__control592()
         parser.AddParsedSubObject(literalEnd)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 103270
-        traceData(3) = 1978
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 103270, 1978, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control593() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        </div>" & vbCrLf & "                                    </fieldset>" & vbCrLf & "                                     <br />" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 105248
-        traceData(3) = 176
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 105248, 176, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGoogleAuthenticatorSettings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         GoogleAuthenticatorSettings = ctrl
         ctrl.ID = "GoogleAuthenticatorSettings"
@@ -119,65 +86,33 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(visibleDiv)
         Dim literalEnd As Global.System.Web.UI.LiteralControl = __BuildControl__control593()
         parser.AddParsedSubObject(literalEnd)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 101013
-        traceData(3) = 4417
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 101013, 4417, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control594() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 105430
-        traceData(3) = 36
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 105430, 36, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control595() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                    <fieldset style=""width: 900px; height: 100%;"">" & vbCrLf & "                                    <legend>Separate Password</legend>" & vbCrLf & "                                        <div style=""padding: 10px;"">" & vbCrLf & "                                            Please specify a password to use if you have selected the 'Separate Password' authentication option." & vbCrLf & "                                            <br /><br />" & vbCrLf & "                                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 105540
-        traceData(3) = 480
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 105540, 480, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control596() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    <strong>Password:</strong> ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106083
-        traceData(3) = 81
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106083, 81, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSeparatePassword() As Global.System.Web.UI.WebControls.TextBox
-        Dim result As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox = New Global.System.Web.UI.WebControls.TextBox()
         SeparatePassword = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -187,35 +122,19 @@ Partial Public Class preferences_default_aspx
         ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.Password
         ctrl.AutoCompleteType = Global.System.Web.UI.WebControls.AutoCompleteType.Disabled
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autocomplete", "off")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106164
-        traceData(3) = 161
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106164, 161, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control597() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106325
-        traceData(3) = 50
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106325, 50, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlAuthPassword2() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         AuthPassword2 = ctrl
         ctrl.ID = "AuthPassword2"
@@ -227,35 +146,19 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(passwordBox)
         Dim literalEnd As Global.System.Web.UI.LiteralControl = __BuildControl__control597()
         parser.AddParsedSubObject(literalEnd)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106020
-        traceData(3) = 361
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106020, 361, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control598() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        </div>" & vbCrLf & "                                     </fieldset>" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106381
-        traceData(3) = 132
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106381, 132, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSeparatePasswordSettings() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         SeparatePasswordSettings = ctrl
         ctrl.ID = "SeparatePasswordSettings"
@@ -267,35 +170,19 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(passwordDiv)
         Dim literalEnd As Global.System.Web.UI.LiteralControl = __BuildControl__control598()
         parser.AddParsedSubObject(literalEnd)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 105466
-        traceData(3) = 1053
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 105466, 1053, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control599() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            </div>" & vbCrLf & "                        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106519
-        traceData(3) = 62
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106519, 62, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlAuthenticationOptionsPage() As Global.Telerik.Web.UI.RadPageView
-        Dim result As Global.Telerik.Web.UI.RadPageView
         Dim ctrl As Global.Telerik.Web.UI.RadPageView = New Global.Telerik.Web.UI.RadPageView()
         AuthenticationOptionsPage = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -359,65 +246,33 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(separatePasswordDiv)
         Dim literal599 As Global.System.Web.UI.LiteralControl = __BuildControl__control599()
         parser.AddParsedSubObject(literal599)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 67236
-        traceData(3) = 39367
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 67236, 39367, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control600() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        <!-- End of Authentication Options Tab -->" & vbCrLf & vbCrLf & "                       <!-- Beginning of Mobile Access Options Tab -->" & vbCrLf & vbCrLf & "                        ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106603
-        traceData(3) = 170
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106603, 170, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control601() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            <div style=""padding: 15px;"">" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106831
-        traceData(3) = 92
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106831, 92, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control602() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                Please select select appropriate options below for accessing Passwordstate via a mobile device.<br /><br />" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106986
-        traceData(3) = 175
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106986, 175, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMobileAccessEnabledDIV() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         MobileAccessEnabledDIV = ctrl
         ctrl.ID = "MobileAccessEnabledDIV"
@@ -425,85 +280,45 @@ Partial Public Class preferences_default_aspx
         Dim literalText As Global.System.Web.UI.LiteralControl = __BuildControl__control602()
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literalText)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 106923
-        traceData(3) = 244
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 106923, 244, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control603() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                " & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107167
-        traceData(3) = 68
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107167, 68, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control604() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107300
-        traceData(3) = 38
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107300, 38, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlImage3() As Global.System.Web.UI.WebControls.Image
-        Dim result As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
         Image3 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Image3"
         ctrl.ImageUrl = "~/images/red-info-16.png"
         ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsBottom
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107338
-        traceData(3) = 99
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107338, 99, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control605() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl("&nbsp;Please note your Passwordstate Security Administrator(s) have disabled mobile access for all users.<br /><br /><br />" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107437
-        traceData(3) = 157
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107437, 157, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMobileAccessDisabledDIV() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         MobileAccessDisabledDIV = ctrl
         ctrl.ID = "MobileAccessDisabledDIV"
@@ -515,35 +330,19 @@ Partial Public Class preferences_default_aspx
         parser.AddParsedSubObject(infoImage)
         Dim literalText As Global.System.Web.UI.LiteralControl = __BuildControl__control605()
         parser.AddParsedSubObject(literalText)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107235
-        traceData(3) = 365
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107235, 365, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control606() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                <strong>Set the Mobile default home page to:</strong>&nbsp;")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107600
-        traceData(3) = 95
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107600, 95, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMobileHomePageAlert() As Global.System.Web.UI.WebControls.Image
-        Dim result As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
         MobileHomePageAlert = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -552,51 +351,32 @@ Partial Public Class preferences_default_aspx
         ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsBottom
         ctrl.Visible = False
         ctrl.ToolTip = "Setting disabled - set by a Passwordstate Security Administrator."
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107695
-        traceData(3) = 204
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107695, 204, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control607() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl("<br />" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107899
-        traceData(3) = 40
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107899, 40, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control609() As Global.System.Web.UI.WebControls.ListItem
-        Dim result As Global.System.Web.UI.WebControls.ListItem
         Dim item As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
         item.Value = "L"
         item.Selected = True
         item.Text = "Password List Search"
-        result = item
-        Return result
+        Return item
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control610() As Global.System.Web.UI.WebControls.ListItem
-        Dim result As Global.System.Web.UI.WebControls.ListItem
         Dim item As Global.System.Web.UI.WebControls.ListItem = New Global.System.Web.UI.WebControls.ListItem()
         item.Value = "P"
         item.Text = "Password Search"
-        result = item
-        Return result
+        Return item
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
@@ -609,42 +389,25 @@ Partial Public Class preferences_default_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMobileHomePage() As Global.System.Web.UI.WebControls.RadioButtonList
-        Dim result As Global.System.Web.UI.WebControls.RadioButtonList
         Dim ctrl As Global.System.Web.UI.WebControls.RadioButtonList = New Global.System.Web.UI.WebControls.RadioButtonList()
         MobileHomePage = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "MobileHomePage"
         ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
         __BuildControl__control608(ctrl.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 107939
-        traceData(3) = 346
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 107939, 346, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control611() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                <br /><br />" & vbCrLf & vbCrLf & "                                <strong>When searching for Password Lists or Passwords, limit the number of records displayed to:</strong>&nbsp;")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 108285
-        traceData(3) = 194
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108285, 194, True})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMobileMaxRecordsAlert() As Global.System.Web.UI.WebControls.Image
-        Dim result As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image = New Global.System.Web.UI.WebControls.Image()
         MobileMaxRecordsAlert = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -653,30 +416,15 @@ Partial Public Class preferences_default_aspx
         ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsBottom
         ctrl.Visible = False
         ctrl.ToolTip = "Setting disabled - set by a Passwordstate Security Administrator."
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 108479
-        traceData(3) = 206
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108479, 206, False})
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control612() As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl = New Global.System.Web.UI.LiteralControl("<br />" & vbCrLf & "                                (as mobile devices typically operate on slower networks, limiting the number of records returned can help improve performance)" & vbCrLf & "                                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 108685
-        traceData(3) = 200
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108685, 200, True})
+        Return ctrl
     End Function
 
 End Class

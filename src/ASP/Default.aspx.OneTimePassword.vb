@@ -13,7 +13,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()>
         Private Function __BuildControlShowOTPSecretButton() As RadButton
-            Dim result As RadButton
             Dim button As New RadButton()
             ' The page field is assigned straight away, so the code-behind reaches this exact
             ' instance by name. Setting it after returning would leave the field null while the
@@ -33,40 +32,24 @@ Namespace ASP
             CType(button, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
             ' The five slots are passed unchanged to __PageInspector_SetTraceData. Slot 0 is
             ' always the control just built and slot 1 is always Nothing in these methods.
-            Dim traceData(4) As Object
-            traceData(0) = button
-            traceData(1) = Nothing
-            traceData(2) = 85176
-            traceData(3) = 172
             ' False in the last slot marks a server control. The literal fragments pass True here.
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = button
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 85176, 172, False})
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control531() As LiteralControl
-            Dim result As LiteralControl
             ' A line break plus indentation only, placed between the Show and Generate buttons. It
             ' renders as the whitespace that separates them in the browser.
             Dim literal As New LiteralControl(vbCrLf & "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 85348
-            traceData(3) = 58
             ' True in the last slot marks a plain literal fragment, in contrast to the server
             ' controls, which pass False.
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 85348, 58, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlGenerateOTPSecretButton() As RadButton
-            Dim result As RadButton
             Dim button As New RadButton()
             GenerateOTPSecretButton = button
             button.SkinID = "Metro"
@@ -75,35 +58,19 @@ Namespace ASP
             button.Text = "Generate"
             button.ToolTip = "Click to generate a new random Secret Key"
             CType(button, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
-            Dim traceData(4) As Object
-            traceData(0) = button
-            traceData(1) = Nothing
-            traceData(2) = 85406
-            traceData(3) = 192
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = button
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 85406, 192, False})
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control532() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf & "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 85598
-            traceData(3) = 58
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 85598, 58, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlClearOTPSecretButton() As RadButton
-            Dim result As RadButton
             Dim button As New RadButton()
             ClearOTPSecretButton = button
             button.SkinID = "Metro"
@@ -112,20 +79,12 @@ Namespace ASP
             button.Text = "Clear"
             button.ToolTip = "Click to clear your Secret Key"
             CType(button, IAttributeAccessor).SetAttribute("style", "margin-top: -2px;")
-            Dim traceData(4) As Object
-            traceData(0) = button
-            traceData(1) = Nothing
-            traceData(2) = 85656
-            traceData(3) = 175
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = button
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 85656, 175, False})
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control533() As LiteralControl
-            Dim result As LiteralControl
             ' This fragment closes the cell holding the label, secret key box and buttons, then
             ' opens a second top-aligned cell with 40 pixels of left padding. The barcode added
             ' next lands in that second cell.
@@ -133,15 +92,8 @@ Namespace ASP
                 "                                                    </td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; padding-left: 40px;"">" & vbCrLf &
                 "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 85831
-            traceData(3) = 230
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 85831, 230, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
@@ -150,7 +102,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlOTPBarcode() As RadBarcode
-            Dim result As RadBarcode
             Dim barcode As New RadBarcode()
             OTPBarcode = barcode
             barcode.ApplyStyleSheetSkin(Me)
@@ -158,29 +109,17 @@ Namespace ASP
             ' Setting Type to QRCode means the barcode renders as a two-dimensional QR symbol. The
             ' QR settings object is then passed on for further configuration.
             barcode.Type = BarcodeType.QRCode
-            Dim size As New Unit(220.0, UnitType.Pixel)
-            barcode.Width = size
-            ' Unit is a structure, so Width already holds its own copy of the first value.
-            ' Reassigning size here does not change Width. Both sides end up as 220 pixels, so the
-            ' QR code renders square.
-            size = New Unit(220.0, UnitType.Pixel)
-            barcode.Height = size
+            barcode.Width = New Unit(220.0, UnitType.Pixel)
+            ' Both sides are 220 pixels, so the QR code renders square.
+            barcode.Height = New Unit(220.0, UnitType.Pixel)
             CType(barcode, IAttributeAccessor).SetAttribute("style", "margin-top: -7px;")
             __BuildControl__control534(barcode.QRCodeSettings)
-            Dim traceData(4) As Object
-            traceData(0) = barcode
-            traceData(1) = Nothing
-            traceData(2) = 86061
-            traceData(3) = 159
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = barcode
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {barcode, Nothing, 86061, 159, False})
+            Return barcode
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control535() As LiteralControl
-            Dim result As LiteralControl
             ' This fragment closes the barcode cell, its row and the table opened earlier inside
             ' OTPVisible. It must stay the last child of that div, or the div's closing tag would
             ' fall inside an open table.
@@ -189,15 +128,8 @@ Namespace ASP
                 "                                                </tr>" & vbCrLf &
                 "                                            </table>" & vbCrLf &
                 "                                            ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 86220
-            traceData(3) = 221
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86220, 221, True})
+            Return literal
         End Function
 
         ''' <summary>
@@ -206,7 +138,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()>
         Private Function __BuildControlOTPVisible() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim div As New HtmlGenericControl("div")
             OTPVisible = div
             div.ID = "OTPVisible"
@@ -253,34 +184,19 @@ Namespace ASP
             parser.AddParsedSubObject(barcode)
             literal535 = __BuildControl__control535()
             parser.AddParsedSubObject(literal535)
-            Dim traceData(4) As Object
-            traceData(0) = div
-            traceData(1) = Nothing
-            traceData(2) = 84600
-            traceData(3) = 1847
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = div
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 84600, 1847, False})
+            Return div
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control536() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf &
                 "                                        </div>" & vbCrLf &
                 "                                    </fieldset>" & vbCrLf &
                 "                                    <br />" & vbCrLf &
                 "                                ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 86447
-            traceData(3) = 175
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86447, 175, True})
+            Return literal
         End Function
 
         ''' <summary>
@@ -289,7 +205,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()>
         Private Function __BuildControlOneTimePasswordSettings() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim div As New HtmlGenericControl("div")
             OneTimePasswordSettings = div
             div.ID = "OneTimePasswordSettings"
@@ -345,35 +260,19 @@ Namespace ASP
             parser.AddParsedSubObject(otpVisibleDiv)
             literal536 = __BuildControl__control536()
             parser.AddParsedSubObject(literal536)
-            Dim traceData(4) As Object
-            traceData(0) = div
-            traceData(1) = Nothing
-            traceData(2) = 78260
-            traceData(3) = 8368
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = div
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 78260, 8368, False})
+            Return div
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control537() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                                ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 86628
-            traceData(3) = 36
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86628, 36, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control538() As LiteralControl
-            Dim result As LiteralControl
             ' This fragment is raw HTML and renders as written. It opens a fieldset, a padded div
             ' and a table that later fragments close. The Authentication Type combo box is placed
             ' inside the last cell opened here.
@@ -397,73 +296,42 @@ Namespace ASP
                 "                                                    <td style=""vertical-align: top; height: 20px; width: 3px;""></td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; height: 20px;"">" & vbCrLf &
                 "                                                         ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 86729
-            traceData(3) = 1606
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 86729, 1606, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control540() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             item.Text = "Yubico OTP"
             ' The value posts back as the string "0", "1" or "2", not as the display text.
             ' Anything reading the selection needs to parse or compare these strings.
             item.Value = "0"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 88604
-            traceData(3) = 55
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 88604, 55, False})
+            Return item
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control541() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             ' The text uses an en dash, not a hyphen. Any comparison against the item text must
             ' use the same character or it will never match.
             item.Text = "OATH – TOTP"
             item.Value = "1"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 88721
-            traceData(3) = 56
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 88721, 56, False})
+            Return item
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control542() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             item.Text = "OATH – HOTP"
             item.Value = "2"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 88891
-            traceData(3) = 56
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 88891, 56, False})
+            Return item
         End Function
 
         ''' <summary>
@@ -483,7 +351,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlYubiType() As RadComboBox
-            Dim result As RadComboBox
             Dim comboBox As New RadComboBox()
             YubiType = comboBox
             comboBox.ApplyStyleSheetSkin(Me)
@@ -499,27 +366,16 @@ Namespace ASP
             ' Every change of selection posts the page back at once. It does not wait for a
             ' separate submit.
             comboBox.AutoPostBack = True
-            Dim size As New Unit(155.0, UnitType.Pixel)
-            comboBox.Width = size
-            ' DropDownWidth gets its own copy of the 155-pixel Unit. The list opens exactly as
-            ' wide as the closed box.
-            size = New Unit(155.0, UnitType.Pixel)
-            comboBox.DropDownWidth = size
+            comboBox.Width = New Unit(155.0, UnitType.Pixel)
+            ' The list opens exactly as wide as the closed box.
+            comboBox.DropDownWidth = New Unit(155.0, UnitType.Pixel)
             __BuildControl__control539(comboBox.Items)
-            Dim traceData(4) As Object
-            traceData(0) = comboBox
-            traceData(1) = Nothing
-            traceData(2) = 88335
-            traceData(3) = 758
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = comboBox
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {comboBox, Nothing, 88335, 758, False})
+            Return comboBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control543() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf &
                 "                                                    </td>" & vbCrLf &
                 "                                                </tr>" & vbCrLf &
@@ -528,20 +384,12 @@ Namespace ASP
                 "                                                    <td style=""vertical-align: top; height: 20px; width: 3px;""></td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; height: 20px;"">" & vbCrLf &
                 "                                                         ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 89093
-            traceData(3) = 579
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89093, 579, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlYubiTOTPTimeStep() As TextBox
-            Dim result As TextBox
             Dim textBox As New TextBox()
             YubiTOTPTimeStep = textBox
             textBox.ApplyStyleSheetSkin(Me)
@@ -550,25 +398,16 @@ Namespace ASP
             ' posted value can still be longer. Nothing here limits the box to digits either, so
             ' the time step arrives as free text.
             textBox.MaxLength = 100
-            Dim size As New Unit(151.0, UnitType.Pixel)
-            textBox.Width = size
+            textBox.Width = New Unit(151.0, UnitType.Pixel)
             ' The box starts empty on the first request. On a postback, the posted value is loaded
             ' after construction and replaces this empty text.
             textBox.Text = ""
-            Dim traceData(4) As Object
-            traceData(0) = textBox
-            traceData(1) = Nothing
-            traceData(2) = 89672
-            traceData(3) = 102
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = textBox
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 89672, 102, False})
+            Return textBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control544() As LiteralControl
-            Dim result As LiteralControl
             ' The hint text follows the time step box in the same cell. The leading space keeps it
             ' from touching the box. The fragment then closes the row and opens the clock drift
             ' row.
@@ -580,42 +419,25 @@ Namespace ASP
                 "                                                    <td style=""vertical-align: top; height: 20px; width: 3px;""></td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; height: 20px;"">" & vbCrLf &
                 "                                                         ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 89774
-            traceData(3) = 614
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 89774, 614, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlYubiTOTPClockDrift() As TextBox
-            Dim result As TextBox
             Dim textBox As New TextBox()
             YubiTOTPClockDrift = textBox
             textBox.ApplyStyleSheetSkin(Me)
             textBox.ID = "YubiTOTPClockDrift"
             textBox.MaxLength = 100
-            Dim size As New Unit(151.0, UnitType.Pixel)
-            textBox.Width = size
+            textBox.Width = New Unit(151.0, UnitType.Pixel)
             textBox.Text = ""
-            Dim traceData(4) As Object
-            traceData(0) = textBox
-            traceData(1) = Nothing
-            traceData(2) = 90388
-            traceData(3) = 104
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = textBox
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 90388, 104, False})
+            Return textBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control545() As LiteralControl
-            Dim result As LiteralControl
             ' The clock drift hint gives its unit as seconds. The fragment then closes the row and
             ' opens the counter row.
             Dim literal As New LiteralControl(" How many seconds your token has drifted over time" & vbCrLf &
@@ -626,42 +448,25 @@ Namespace ASP
                 "                                                    <td style=""vertical-align: top; height: 20px; width: 3px;""></td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; height: 20px;"">" & vbCrLf &
                 "                                                         ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 90492
-            traceData(3) = 627
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 90492, 627, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlYubiHOTPUserCounter() As TextBox
-            Dim result As TextBox
             Dim textBox As New TextBox()
             YubiHOTPUserCounter = textBox
             textBox.ApplyStyleSheetSkin(Me)
             textBox.ID = "YubiHOTPUserCounter"
             textBox.MaxLength = 100
-            Dim size As New Unit(151.0, UnitType.Pixel)
-            textBox.Width = size
+            textBox.Width = New Unit(151.0, UnitType.Pixel)
             textBox.Text = ""
-            Dim traceData(4) As Object
-            traceData(0) = textBox
-            traceData(1) = Nothing
-            traceData(2) = 91119
-            traceData(3) = 105
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = textBox
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 91119, 105, False})
+            Return textBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control546() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(" What the current Counter is for your token" & vbCrLf &
                 "                                                    </td>" & vbCrLf &
                 "                                                </tr>" & vbCrLf &
@@ -670,42 +475,25 @@ Namespace ASP
                 "                                                    <td style=""vertical-align: top; height: 20px; width: 3px;""></td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: top; height: 20px;"">" & vbCrLf &
                 "                                                         ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 91224
-            traceData(3) = 624
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 91224, 624, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlYubiHOTPOTPDigits() As TextBox
-            Dim result As TextBox
             Dim textBox As New TextBox()
             YubiHOTPOTPDigits = textBox
             textBox.ApplyStyleSheetSkin(Me)
             textBox.ID = "YubiHOTPOTPDigits"
             textBox.MaxLength = 100
-            Dim size As New Unit(151.0, UnitType.Pixel)
-            textBox.Width = size
+            textBox.Width = New Unit(151.0, UnitType.Pixel)
             textBox.Text = ""
-            Dim traceData(4) As Object
-            traceData(0) = textBox
-            traceData(1) = Nothing
-            traceData(2) = 91848
-            traceData(3) = 103
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = textBox
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 91848, 103, False})
+            Return textBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control547() As LiteralControl
-            Dim result As LiteralControl
             ' This hint ends the last row and closes the table. The digits box is the final field
             ' in this fieldset's table.
             Dim literal As New LiteralControl(" Generally 6 or 8 digits (for Counter-Based authentication)" & vbCrLf &
@@ -713,39 +501,23 @@ Namespace ASP
                 "                                                </tr>" & vbCrLf &
                 "                                            </table>" & vbCrLf &
                 "                                            ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 91951
-            traceData(3) = 273
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 91951, 273, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control548() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf &
                 "                                                <table style=""padding-top: 2px; border: 0px;"">" & vbCrLf &
                 "                                                <tr>" & vbCrLf &
                 "                                                    <td style=""width:135px; vertical-align: top;"">" & vbCrLf &
                 "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 92266
-            traceData(3) = 308
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 92266, 308, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabel13() As Label
-            Dim result As Label
             Dim label As New Label()
             Label13 = label
             label.ApplyStyleSheetSkin(Me)
@@ -754,38 +526,22 @@ Namespace ASP
             ' specifies a different weight.
             label.Font.Bold = True
             label.Text = "Secret Key: "
-            Dim traceData(4) As Object
-            traceData(0) = label
-            traceData(1) = Nothing
-            traceData(2) = 92574
-            traceData(3) = 88
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = label
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 92574, 88, False})
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control549() As LiteralControl
-            Dim result As LiteralControl
             Dim literal As New LiteralControl(vbCrLf &
                 "                                                    </td>" & vbCrLf &
                 "                                                    <td style=""vertical-align: middle;"">" & vbCrLf &
                 "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 92662
-            traceData(3) = 207
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 92662, 207, True})
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabel14() As Label
-            Dim result As Label
             Dim label As New Label()
             Label14 = label
             label.ApplyStyleSheetSkin(Me)
@@ -794,32 +550,17 @@ Namespace ASP
             ' or Text on Label14.
             label.ForeColor = System.Drawing.Color.Red
             label.Text = "Secret Key saved to database"
-            Dim traceData(4) As Object
-            traceData(0) = label
-            traceData(1) = Nothing
-            traceData(2) = 92869
-            traceData(3) = 103
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
-            result = label
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 92869, 103, False})
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control550() As LiteralControl
-            Dim result As LiteralControl
             ' The &nbsp; entity renders one non-breaking space after the saved-key label, because
             ' LiteralControl text is written without encoding.
             Dim literal As New LiteralControl(" &nbsp;" & vbCrLf & "                                                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 92972
-            traceData(3) = 65
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 92972, 65, True})
+            Return literal
         End Function
     End Class
 End Namespace

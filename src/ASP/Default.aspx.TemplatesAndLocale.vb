@@ -63,12 +63,10 @@ Partial Public Class preferences_default_aspx
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "SortHomeFolderGrids"
         comboBox.Skin = "Metro"
-        Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        comboBox.Width = size
+        comboBox.Width = New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
         comboBox.AutoPostBack = True
         comboBox.CausesValidation = False
-        size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
-        comboBox.MaxHeight = size
+        comboBox.MaxHeight = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         __BuildControl__control186(comboBox.Items)
         Me.__PageInspector_SetTraceData(New Object() {comboBox, Nothing, 30298, 1103, False})
@@ -159,12 +157,10 @@ Partial Public Class preferences_default_aspx
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "DefaultPasswordListTemplate"
         comboBox.Skin = "Metro"
-        Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        comboBox.Width = size
+        comboBox.Width = New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
         comboBox.AutoPostBack = True
         comboBox.CausesValidation = False
-        size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
-        comboBox.MaxHeight = size
+        comboBox.MaxHeight = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         __BuildControl__control197(comboBox.Items)
         Me.__PageInspector_SetTraceData(New Object() {comboBox, Nothing, 31918, 605, False})
@@ -255,12 +251,10 @@ Partial Public Class preferences_default_aspx
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "DefaultPasswordListTemplatePermissions"
         comboBox.Skin = "Metro"
-        Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        comboBox.Width = size
+        comboBox.Width = New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
         comboBox.AutoPostBack = True
         comboBox.CausesValidation = False
-        size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
-        comboBox.MaxHeight = size
+        comboBox.MaxHeight = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         __BuildControl__control203(comboBox.Items)
         Me.__PageInspector_SetTraceData(New Object() {comboBox, Nothing, 33089, 616, False})
@@ -302,10 +296,8 @@ Partial Public Class preferences_default_aspx
         comboBox.ApplyStyleSheetSkin(Me)
         comboBox.ID = "LocaleComboBox"
         comboBox.Skin = "Metro"
-        Dim size As New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
-        comboBox.Width = size
-        size = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
-        comboBox.MaxHeight = size
+        comboBox.Width = New WebControls.Unit(420.0R, WebControls.UnitType.Pixel)
+        comboBox.MaxHeight = New WebControls.Unit(300.0R, WebControls.UnitType.Pixel)
         comboBox.Sort = RadComboBoxSort.Ascending
         DirectCast(comboBox, IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         Me.__PageInspector_SetTraceData(New Object() {comboBox, Nothing, 34139, 166, False})
