@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules, branches and error paths the page's jobs rest on, in the running site: who sees
+''' The rules, branches and error paths the page's tasks rest on, in the running site: who sees
 ''' what when the page opens, what Save refuses, and the two-factor and grid rules.
 ''' </summary>
 Public Class RuleTests
@@ -204,7 +204,7 @@ Public Class RuleTests
             Passwordstate.Database.Execute("INSERT INTO browser_extension_ignored_urls (user_id, url) VALUES (@UserID, @URL)", "UserID", Ajones, "URL", "https://site" & i.ToString("00") & ".example")
         Next
         Dim page = PageClient.Open(Ajones)
-        Xunit.Assert.Equal(10, JobTests.GridURLs(page).Length)
+        Xunit.Assert.Equal(10, PageTaskTests.GridURLs(page).Length)
         Xunit.Assert.Contains("12 items", page.Html)
 
         page.Fields("URL") = ""
@@ -212,17 +212,17 @@ Public Class RuleTests
         Xunit.Assert.Contains("12 items", page.Html)
 
         page.PostBack("RadGrid1", "Sort$URL")
-        Dim ascending = JobTests.GridURLs(page)
+        Dim ascending = PageTaskTests.GridURLs(page)
         Xunit.Assert.Equal("https://intranet.corp.example", ascending(0))
         Xunit.Assert.Equal(ascending.OrderBy(Function(u) u, System.StringComparer.Ordinal).ToArray(), ascending)
         page.PostBack("RadGrid1", "Page$Next")
-        Xunit.Assert.Equal({"https://site10.example", "https://wiki.corp.example"}, JobTests.GridURLs(page))
+        Xunit.Assert.Equal({"https://site10.example", "https://wiki.corp.example"}, PageTaskTests.GridURLs(page))
         page.PostBack("RadGrid1", "Sort$URL")
-        Xunit.Assert.Equal("https://intranet.corp.example", JobTests.GridURLs(page).Last())
+        Xunit.Assert.Equal("https://intranet.corp.example", PageTaskTests.GridURLs(page).Last())
 
         page.Fields("RadGrid1$Filter$URL") = "CORP"
         page.PostBack("RadGrid1", "Filter")
-        Xunit.Assert.Equal({"https://wiki.corp.example", "https://intranet.corp.example"}, JobTests.GridURLs(page))
+        Xunit.Assert.Equal({"https://wiki.corp.example", "https://intranet.corp.example"}, PageTaskTests.GridURLs(page))
     End Sub
 
 End Class

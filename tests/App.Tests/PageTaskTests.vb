@@ -1,8 +1,8 @@
 ''' <summary>
-''' Each job of the Preferences page, once, the way a browser does it in the running site, signed in
-''' as a seeded account (src/schema.sql).
+''' Each task a user does on the Preferences page, once, the way a browser does it in the running
+''' site, signed in as a seeded account (src/schema.sql).
 ''' </summary>
-Public Class JobTests
+Public Class PageTaskTests
     Inherits SiteTest
 
     Private Const Ajones As String = "CORP\ajones"
